@@ -3,6 +3,12 @@ Imports System.Drawing.Drawing2D
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+    Dim PeqbgImage As Bitmap
+    Dim PeqG As Graphics
+    Dim PeqPmain() As PointF
+    Dim Peqsw As Short
+    Dim PeqBtResetAllPeq, PeqBtBypass As Button
+
     Private Sub initPeq()
         TabPagePeqPictureBox = PictureBox18
         PeqBtResetAllPeq = Button105

@@ -14,7 +14,7 @@ Partial Public Class Form1
         ' controls and overwrite daQ and daGain. Nothing is drawn unless Peqsw is 1.
         If Peqsw <> 1 Then Exit Sub
 
-        Dim PeqW, PeqH As Integer
+        Dim PeqW, PeqH As Single
         ' Width and height are one less than the client size. DrawRectangle covers x through x +
         ' PeqW inclusive, so this keeps the border inside the picture box.
         PeqW = TabPagePeqPictureBox.ClientSize.Width - 1

@@ -6,6 +6,10 @@ Imports System.Math
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+    Dim saveToMcu(15), ReNamePreBt(15) As ToolStripMenuItem
+    Dim RouteBt(15), RoutePreBt(5), bt(62) As Button
+    Dim RouteVol(15) As NumericUpDown
+
     Private Sub initSaveToMcu()
         saveToMcu(0) = saveToMcu1
         saveToMcu(1) = saveToMcu2

@@ -4,6 +4,13 @@ Imports System.IO.Ports
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+    Dim SystemSetGainBt(7), SystemSetDelayBt(7), SystemSetPeqBt(7), SystemSetXoverBt(3) As Button
+    Dim DelayValue(7) As NumericUpDown
+    Dim DelayLabel(7) As Label
+    Dim DelayTimeMs(7), VolLevel(7) As Single
+    Dim InputALevelLabel(34), InputBLevelLabel(34), InputDLevelLabel(34) As Label
+    Dim OutputALevelLabel(34), OutputBLevelLabel(34), OutputDLevelLabel(34) As Label
+
     ''' <summary>
     ''' Routes one input to all four outputs at full level. RouteBt and RouteVol are indexed output
     ''' * 4 + input. Index is the input (0-3) and each +4 steps to the next output. Index above 3

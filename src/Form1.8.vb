@@ -4,6 +4,10 @@ Option Infer On
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+    Dim GainMuteBt(8), GainOutPhase(7) As Button
+    Dim PictureBoxGainImage As Bitmap
+    Dim PictureBoxGainG As Graphics
+
     ''' <summary>
     ''' Draws a bar meter. LevelLabel(34) is the bottom segment and LevelLabel(0) the top, so the
     ''' array needs at least 35 labels. Every segment is cleared first, and each test is

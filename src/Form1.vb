@@ -4,6 +4,13 @@ Partial Public Class Form1
     Dim FormOn As Byte
     Dim usbRunStatus As Boolean = True
     Dim openFileTongBu As Byte = 0
+    Public closeTime As Integer
+    Public reN As String
+    Dim DeviceName, softVer As String
+    Dim openFileFlag, currentMode, PowerFlag As Short
+    Enum eTEST_t
+        TEST_NONE = 0
+    End Enum
 
     Private Sub Button44_Click(sender As Object, e As EventArgs)
         SendData(TestText.Text)
