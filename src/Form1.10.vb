@@ -30,10 +30,13 @@ Partial Public Class Form1
         PoInit.X = 0
         ' The flat response sits at mid-height; for example h = 299 gives 149.5.
         PoInit.Y = h / 2
+        poY = PoInit.Y
+        Me.H = h
         ' There are Peqz curve points per pixel. The loop below fills PeqN + 1 entries, so
         ' PeqPmain and PeqPmainTemp need at least that many. For example, w = 399 and Peqz = 2
         ' give PeqN = 798 and 799 points.
         PeqN = w * Peqz
+        ReDim PeqPmain(PeqN), PeqPmainTemp(PeqN)
         Dim x As Single = 0
         Dim i As Integer
         Dim y As Integer

@@ -1,9 +1,9 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private PrecisionNum As Single
+    Private PrecisionNum As Single = 4
 
-    Private Peqz As Short '一个像素点对应的频率密度
+    Private Peqz As Short = 1 '一个像素点对应的频率密度
     Private Peqn As Integer
     Private PeqPmainTemp As PointF()
 
@@ -11,9 +11,9 @@ Partial Public Class Form1
     Private PeqLpP As PointF 'HLF
     Private PeqEqN As Short, PeqdataFc As Single, PeqdataQ As Single, PeqdataGain As Single, PeqEqPingZhi As Short, PeqEqMouseDownLR As Short
 
-    Private PeqEqCheckBox() As CheckBox
-    Private PeqEqDataGain() As NumericUpDown
-    Private PeqEqType() As ComboBox
+    Private PeqEqCheckBox(15) As CheckBox
+    Private PeqEqDataGain(15) As NumericUpDown
+    Private PeqEqType(15) As ComboBox
     Private PeqEqDataHPFilter As ComboBox
     Private PeqEqDataLPFilter As ComboBox
 

@@ -111,9 +111,9 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private LimiterThresholdValue() As Decimal
-    Private LimiterAttackTimeValue() As Decimal
-    Private LimiterReleaseValue() As Decimal
+    Private LimiterThresholdValue(7) As Decimal
+    Private LimiterAttackTimeValue(7) As Decimal
+    Private LimiterReleaseValue(7) As Decimal
 
     Private Sub initLimiter()
         ' The loop includes PeqChNMax, so each array needs PeqChNMax + 1 elements.

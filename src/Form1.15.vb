@@ -33,7 +33,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' A LimeGreen back colour marks a channel as linked to the others in its group.
     ''' </summary>
-    Private LinkBt() As Button 'Link Button类型数组，用它保存8个高亮的界面
+    Private LinkBt(7) As Button 'Link Button类型数组，用它保存8个高亮的界面
     Private selectPeqChInitFlag As Boolean 'Peq选择通道初始化标志
 #End Region
 
@@ -49,7 +49,7 @@ Partial Public Class Form1
 #End Region
 
 #Region "SpeakersSelect全部用到的变量定义"
-    Private BtSpeakers() As ToolStripMenuItem '扬声器下拉菜单数组
+    Private BtSpeakers(23) As ToolStripMenuItem '扬声器下拉菜单数组
 #End Region
 
 #Region "发送数据定时器用到的全部变量定义"

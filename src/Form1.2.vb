@@ -11,24 +11,24 @@ Partial Public Class Form1
     ''' </summary>
     Dim TestModeForYongHu As Short
     Public userSn As String
-    Dim Btitle() As Button
+    Dim Btitle(14) As Button
     ''' <summary>
     ''' Only the bounds of this array are used here; they set how many PeqEqDataFc entries
     ''' initMinMax updates, so PeqEqDataFc needs at least as many elements.
     ''' </summary>
-    Dim PeqEqP() As PointF
-    Dim PeqEqDataFc() As NumericUpDown
+    Dim PeqEqP(15) As PointF
+    Dim PeqEqDataFc(15) As NumericUpDown
     Dim PeqEqDataHPFc As NumericUpDown
     Dim PeqEqDataLPFc As NumericUpDown
     Dim PeqChN As Short
-    Dim InputCLevelLabel() As Label
-    Dim OutputCLevelLabel() As Label
+    Dim InputCLevelLabel(34) As Label
+    Dim OutputCLevelLabel(34) As Label
 
     ''' <summary>
     ''' Filled by initLanguage: slot 0 is English and slot 1 is Chinese. BtLanguage_Click relies on
     ''' this order.
     ''' </summary>
-    Dim BtLanguage() As ToolStripMenuItem
+    Dim BtLanguage(1) As ToolStripMenuItem
     Dim DeviceNum As Short
 
     Friend WithEvents Label82 As System.Windows.Forms.Label

@@ -16,7 +16,7 @@ Partial Public Class Form1
     Dim FontDeviceStatusSuccess, FontDeviceStatusError, FontDeviceStatusSearch As String  '连接状态的3个
     Public FontTongBu As String '正在同步
     Dim H As Integer  '计数器//改善刷新速度
-    Public HID As USBHid
+    Public HID As New USBHid
     Friend FrmMy As Form1
     Dim usbSearchDeviceThread As Thread
     Dim mySocket As Socket
@@ -27,10 +27,10 @@ Partial Public Class Form1
     Dim countForMsgFlash As Short   '闪烁计数器
     Dim usbToMcuCount As Short
     Dim usbToMcuRate As Short
-    Dim usbToMcuData As ArrayList '上发送的数据
+    Dim usbToMcuData As New ArrayList '上发送的数据
     Dim SendDataOkFlag As Short '上一帧数据发送完毕才能发送下一帧数据
     Dim sendDataTemp As String
-    Dim sysSetPre() As Button
+    Dim sysSetPre(15) As Button
     Dim showTongBuSw As Short  '显示同步窗口 1显示 2不显示
 
     Friend WithEvents Label188 As Label

@@ -17,7 +17,7 @@ Partial Public Class Form1
 
 #Region "GroupBoxMain"
     Dim startP As PointF
-    Private GroupBoxMain() As GroupBox
+    Private GroupBoxMain(7) As GroupBox
     Private Sub SendDataForGainOutPhase(ByVal num As Short, ByVal s As Short)
         ' Register number is the channel plus 48, as four hex digits; channel 2 gives 50, sent as
         ' "0032 00 01 " followed by s.
@@ -339,15 +339,15 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private GainVolMaxBt() As Button
-    Private GainVolMaxNum() As NumericUpDown
-    Private GainText() As TextBox
-    Private GainPictureBox() As PictureBox
-    Private GainBt() As Button
+    Private GainVolMaxBt(8) As Button
+    Private GainVolMaxNum(8) As NumericUpDown
+    Private GainText(8) As TextBox
+    Private GainPictureBox(8) As PictureBox
+    Private GainBt(8) As Button
     Private GainNum As Short
     Private startMove
-    Private GainStrData() As String
-    Private jiange As Single
+    Private GainStrData(8) As String
+    Private jiange As Single = 20
 #End Region
     ''' <summary>
     ''' Array order matters: showGroupBoxMain sends buttons 6..13 to box 6 and button 14 to box 7.
@@ -470,21 +470,21 @@ Partial Public Class Form1
     ''' <summary>
     ''' Channel defaults in initOut write to indexes 5..7, so this must be at least 7.
     ''' </summary>
-    Private PeqChNMax As Short '最大通道序号
+    Private PeqChNMax As Short = 7 '最大通道序号
 
 
     '输出通道Peq滤波器参数
-    Private OutPeqDataFc(,) As Single '频率
-    Private OutPeqDataQ(,) As Single '品质因数
-    Private OutPeqDataGain(,) As Single '增益dB
-    Private OutPeqEqType(,) As Short '均衡类型
-    Private OutPeqCheckBox(,) As Boolean '通断
-    Private OutPeqDataPingZhi(,) As Boolean 'K型均衡,平直调整
-    Private OutPeqDataHPFc() As Single '高通转折频率
-    Private OutPeqDataLPFc() As Single '低通转折频率
-    Private OutPeqDataHPFilterNum() As Short '高通通断
-    Private OutPeqDataLPFilterNum() As Short '低通通断
-    Private OutPeqBypass() As Short 'Peq旁通
+    Private OutPeqDataFc(7, 15) As Single '频率
+    Private OutPeqDataQ(7, 15) As Single '品质因数
+    Private OutPeqDataGain(7, 15) As Single '增益dB
+    Private OutPeqEqType(7, 15) As Short '均衡类型
+    Private OutPeqCheckBox(7, 15) As Boolean '通断
+    Private OutPeqDataPingZhi(7, 15) As Boolean 'K型均衡,平直调整
+    Private OutPeqDataHPFc(7) As Single '高通转折频率
+    Private OutPeqDataLPFc(7) As Single '低通转折频率
+    Private OutPeqDataHPFilterNum(7) As Short '高通通断
+    Private OutPeqDataLPFilterNum(7) As Short '低通通断
+    Private OutPeqBypass(7) As Short 'Peq旁通
 
 #End Region
 
@@ -591,8 +591,8 @@ Partial Public Class Form1
 
 
     '辅助
-    Private PeqEqDataQ() As NumericUpDown
-    Private PeqEqPingZhiCheck() As CheckBox
+    Private PeqEqDataQ(15) As NumericUpDown
+    Private PeqEqPingZhiCheck(15) As CheckBox
 
 
 End Class
