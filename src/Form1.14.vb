@@ -206,7 +206,7 @@ Partial Public Class Form1
             Try
                 zDebug("正在连接到192.168.4.1:8060......")
                 mySocket = New Socket(AddressFamily.InterNetwork, SocketType.Stream, ProtocolType.Tcp)
-                mySocket.Connect(New IPEndPoint(IPAddress.Parse("192.168.4.1"), 8060))
+                mySocket.Connect(New IPEndPoint(IPAddress.Parse(If(Global.System.Configuration.ConfigurationManager.AppSettings("WiFiAddress"), "192.168.4.1")), 8060))
                 zDebug("WiFi连接成功")
                 Dim T As Thread
                 ' The receive thread starts before the first request so the reply is not missed.

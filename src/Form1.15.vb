@@ -118,7 +118,7 @@ Partial Public Class Form1
         If mb = MsgBoxResult.Yes Then
             zDebug("直接打开文件Resources\" & n & ".speaker同步")
             ' The relative path resolves against the current directory, not the startup folder.
-            Call checkModeFile("Resources\" & n & ".speaker")
+            Call checkModeFile("Resources/" & n & ".speaker")
         Else
         End If
     End Sub

@@ -443,7 +443,7 @@ Partial Public Class Form1
                     ' The write comes before the reload, so the screen texts change only through
                     ' what OpenInitFont reads back from this file. The path is relative to the
                     ' working directory.
-                    OpenInitFont("Resources\save.save")
+                    OpenInitFont("Resources/save.save")
                 End If
 
             Else

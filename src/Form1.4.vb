@@ -45,7 +45,7 @@ Partial Public Class Form1
             ' StreamWriter without append replaces any existing save file, and the path is
             ' relative to the current working directory. Each value holds the English text, then
             ' "/", then the Chinese text, as in "Exit/退出".
-            Using writer As New System.IO.StreamWriter("Resources\save.save")
+            Using writer As New System.IO.StreamWriter("Resources/save.save")
                 writer.WriteLine("Language=English")
                 writer.WriteLine("sysSetPre1.Text=Meeting/会议") '增加预设“Meeting/会议”
                 writer.WriteLine("sysSetPre2.Text=Perform/商演")

@@ -153,7 +153,7 @@ Partial Public Class Form1
             ff.Close()
             initSaveFile()
         End If
-        OpenInitFont("Resources\save.save")
+        OpenInitFont("Resources/save.save")
     End Sub
 
     Public Sub WriteSaveFile(addr As String, data As String)
@@ -162,7 +162,7 @@ Partial Public Class Form1
         Dim readLine(1000) As String, i As Integer
         Dim myArr As String()
         Try
-            Using sr As New System.IO.StreamReader("Resources\save.save")
+            Using sr As New System.IO.StreamReader("Resources/save.save")
                 Do While sr.EndOfStream = False
                     readLine(i) = sr.ReadLine
                     i = i + 1
@@ -170,7 +170,7 @@ Partial Public Class Form1
             End Using
             ' The reader is closed and every line buffered before this writer opens the same file,
             ' because opening it truncates the file.
-            Using sw = New System.IO.StreamWriter("Resources\save.save")
+            Using sw = New System.IO.StreamWriter("Resources/save.save")
                 For j As Integer = 0 To i - 1
                     myArr = Split(readLine(j), "=")
                     ' Keys match after trimming, but the untrimmed key is written back, so the
@@ -209,7 +209,7 @@ Partial Public Class Form1
         ReadSaveFile = ""
         Try
             ' The path is relative, so it resolves against the current working directory.
-            Using sr As New System.IO.StreamReader("Resources\save.save")
+            Using sr As New System.IO.StreamReader("Resources/save.save")
                 Dim saveArr As String()
                 While sr.EndOfStream = False
                     saveArr = Split(sr.ReadLine, "=")

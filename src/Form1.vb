@@ -23,7 +23,7 @@ Partial Public Class Form1
             ' Any other value skips saving, but the window still closes.
             CloseWindow.ShowDialog()
 
-            Dim fileName1 As String = "user\" & DeviceName & ".dat" 'save path
+            Dim fileName1 As String = "user/" & DeviceName & ".dat" 'save path
             '保存的文件名，防止文件名相同
             If closeTime = 0 Then
                 If (System.IO.Directory.Exists("user") = False) Then
@@ -34,7 +34,7 @@ Partial Public Class Form1
                 ' Existing files are never overwritten. After DeviceName.dat the names tried are
                 ' DeviceName0.dat, DeviceName1.dat and so on.
                 While My.Computer.FileSystem.FileExists(fileName1)
-                    fileName1 = "user\" & DeviceName & m & ".dat"
+                    fileName1 = "user/" & DeviceName & m & ".dat"
                     m += 1
                 End While
                 zDebug("文件已经保存")
@@ -78,7 +78,7 @@ Partial Public Class Form1
         FormOn = 1
 
         ' The settings file is checked before ReadSaveFile reads the connection mode from it.
-        checkFile("Resources\save.save")
+        checkFile("Resources/save.save")
         initOut()
 
         Select Case ReadSaveFile("SetConnectModeSelect")
