@@ -292,7 +292,7 @@ Partial Public Class Form1
 
 #Region "readme about软件帮助"
 
-    Private Sub AboutToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub AboutToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboutToolStripMenuItem.Click
         About.ShowDialog()
     End Sub
 

@@ -12,7 +12,7 @@ Partial Public Class Form1
     Dim setPowerMsgBoxTitle, setPowerMsgBoxMsg As String
     Dim setPreMsgBoxTitle, setPreMsgBoxMsg As String
     Dim setRoutePreMsgBoxTitle, setRoutePreMsgBoxMsg As String
-    Dim FontOn, FontOff As String   '打开关闭
+    Dim FontOn As String = "ON", FontOff As String = "OFF"   '打开关闭
     Dim FontDeviceStatusSuccess, FontDeviceStatusError, FontDeviceStatusSearch As String  '连接状态的3个
     Public FontTongBu As String '正在同步
     Dim H As Integer  '计数器//改善刷新速度

@@ -435,6 +435,7 @@ Partial Public Class Form1
         RoutePreBt(5) = Button78
 
         For i As Integer = 0 To UBound(RouteBt)
+            AddHandler RouteBt(i).Click, AddressOf RouteBt_Click
         Next
         For i As Integer = 0 To UBound(RouteVol)
             AddHandler RouteVol(i).ValueChanged, AddressOf RouteVol_ValueChanged

@@ -12,7 +12,7 @@ Partial Public Class Form1
         TEST_NONE = 0
     End Enum
 
-    Private Sub Button44_Click(sender As Object, e As EventArgs)
+    Private Sub Button44_Click(sender As Object, e As EventArgs) Handles Button44.Click
         SendData(TestText.Text)
     End Sub
 
@@ -90,7 +90,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub OpenToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub OpenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OpenToolStripMenuItem.Click
         ' 文件过滤
         zOpenFile.Filter = "dat Documents(*.dat)|*.dat|txt Documents(*.txt)|*.txt|rpc Documents(*.rpc)|*.rpc|RTF Documents(*.rtf)|*.rtf|All Files(*.*)|*.*"
         zOpenFile.ShowDialog()
@@ -221,7 +221,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub SaveToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub SaveToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveToolStripMenuItem.Click
         '文件过滤
         zSaveFile.Filter = "dat Documents(*.dat)|*.dat|txt Documents (*.txt)|*.txt|rpc Documents(*.rpc)|*.rpc|RTF Documents(*.rtf)|*.rtf|Others(*.*)|*.*"
         zSaveFile.FileName = DeviceName
@@ -423,7 +423,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
         Me.Close()
     End Sub
 
