@@ -230,6 +230,7 @@ Partial Public Class Form1
         If TextBoxTestModeSn.Text = pw Or TextBoxTestModeSn.Text = Lock.AdminPasssWord Then
             PanelTestModeSn.Visible = False
             setTestMode()
+            SendData("0610 0 1 " & TestModeForYongHu.ToString)
             AcceptButton = Nothing
         Else
             MsgBox("PassWords Error!", MsgBoxStyle.Exclamation, "Error")

@@ -7,6 +7,7 @@ Imports System.Threading
 ''' </summary>
 Public Module Harness
     Private uiControl As Control
+    Private Const Flags As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
 
     Private Sub EnsureUi()
         If uiControl IsNot Nothing Then Exit Sub
@@ -33,31 +34,71 @@ Public Module Harness
         uiControl.Invoke(a)
     End Sub
 
-    ''' <summary>Runs a on the UI thread, clicking the named button of each dialog it opens, in order.</summary>
-    Public Sub UiAnswering(a As Action, ParamArray answers As String())
-        Dim done As Boolean
-        Dim clicker As New Thread(Sub()
-                                      For Each answer In answers
-                                          While Not done AndAlso Not Ui(Function() ClickDialogButton(answer))
-                                              Thread.Sleep(100)
-                                          End While
-                                      Next
-                                  End Sub)
-        clicker.IsBackground = True
-        clicker.Start()
-        Ui(a)
+    ''' <summary>
+    ''' Runs open on the UI thread; while the dialogs it opens are up, runs each step on the UI
+    ''' thread, in order, until the step returns True. Fails if a step never got its turn.
+    ''' </summary>
+    Public Sub UiDialogs(open As Action, ParamArray steps As Func(Of Boolean)())
+        Dim done As Boolean, finished As Integer
+        Dim worker As New Thread(Sub()
+                                     For Each s In steps
+                                         While Not Ui(s)
+                                             If done Then Exit Sub
+                                             Thread.Sleep(100)
+                                         End While
+                                         finished += 1
+                                     Next
+                                 End Sub)
+        worker.IsBackground = True
+        worker.Start()
+        Ui(open)
         done = True
-        clicker.Join(5000)
+        worker.Join(5000)
+        Assert.Equal(steps.Length, finished)
     End Sub
 
-    Private Function ClickDialogButton(text As String) As Boolean
-        For Each f As Form In Application.OpenForms
-            If f.Modal AndAlso f.Visible Then
-                Dim b = FindButton(f, text)
-                If b IsNot Nothing Then b.PerformClick() : Return True
-            End If
-        Next
-        Return False
+    Private Function OpenDialogs() As List(Of Form)
+        Return Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso f.Visible).ToList()
+    End Function
+
+    ''' <summary>Step: clicks the button with this text on an open dialog (after the step returns).</summary>
+    Public Function Click(text As String) As Func(Of Boolean)
+        Return Function()
+                   For Each f In OpenDialogs()
+                       Dim b = FindButton(f, text)
+                       If b IsNot Nothing Then
+                           f.BeginInvoke(New Action(AddressOf b.PerformClick))
+                           Return True
+                       End If
+                   Next
+                   Return False
+               End Function
+    End Function
+
+    ''' <summary>Step: types value into the named text box of an open dialog.</summary>
+    Public Function Fill(name As String, value As String) As Func(Of Boolean)
+        Return Function()
+                   For Each f In OpenDialogs()
+                       Dim found = f.Controls.Find(name, True)
+                       If found.Length > 0 Then found(0).Text = value : Return True
+                   Next
+                   Return False
+               End Function
+    End Function
+
+    ''' <summary>Step: a message box with this text is open; it is answered with button.</summary>
+    Public Function Message(text As String, Optional button As String = "OK") As Func(Of Boolean)
+        Return Function()
+                   For Each f In OpenDialogs()
+                       Dim field = f.GetType().GetField("msgbox_text", Flags)
+                       If field IsNot Nothing AndAlso CStr(field.GetValue(f)) = text Then
+                           Dim b = FindButton(f, button)
+                           f.BeginInvoke(New Action(AddressOf b.PerformClick))
+                           Return True
+                       End If
+                   Next
+                   Return False
+               End Function
     End Function
 
     Private Function FindButton(c As Control, text As String) As Button
@@ -97,21 +138,12 @@ Public Module Harness
 
     ''' <summary>Disposes Form1 without the exit dialog, so the next test gets a new one.</summary>
     Public Sub DisposeForm1()
-        Ui(Sub()
-               Dim f = TelmeMex.My.MyProject.Forms.Form1
-               f.Dispose()
-           End Sub)
+        Ui(Sub() TelmeMex.My.MyProject.Forms.Form1.Dispose())
     End Sub
-
-    Private Const Flags As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
 
     Public Function Field(o As Object, name As String) As Object
         Return o.GetType().GetField(name, Flags).GetValue(o)
     End Function
-
-    Public Sub SetField(o As Object, name As String, value As Object)
-        o.GetType().GetField(name, Flags).SetValue(o, value)
-    End Sub
 
     Public Function CallPrivate(o As Object, name As String, ParamArray args As Object()) As Object
         Return o.GetType().GetMethod(name, Flags).Invoke(o, args)
