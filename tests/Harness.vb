@@ -41,9 +41,18 @@ Public Module Harness
     Public Sub UiDialogs(open As Action, ParamArray steps As Func(Of Boolean)())
         Dim done As Boolean, finished As Integer
         Dim worker As New Thread(Sub()
+                                     Dim giveUp = DateTime.Now.AddSeconds(20)
                                      For Each s In steps
-                                         While Not Ui(s)
+                                         While Not Passes(s)
                                              If done Then Exit Sub
+                                             If DateTime.Now > giveUp Then
+                                                 ' A step that never comes closes the dialogs, so the test fails instead of hanging.
+                                                 While Not done
+                                                     Ui(Sub() OpenDialogs().ForEach(Sub(d) d.BeginInvoke(New Action(AddressOf d.Close))))
+                                                     Thread.Sleep(500)
+                                                 End While
+                                                 Exit Sub
+                                             End If
                                              Thread.Sleep(100)
                                          End While
                                          finished += 1
@@ -53,9 +62,17 @@ Public Module Harness
         worker.Start()
         Ui(open)
         done = True
-        worker.Join(5000)
+        worker.Join()
         Assert.Equal(steps.Length, finished)
     End Sub
+
+    Private Function Passes(s As Func(Of Boolean)) As Boolean
+        Try
+            Return Ui(s)
+        Catch
+            Return False
+        End Try
+    End Function
 
     Private Function OpenDialogs() As List(Of Form)
         Return Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso f.Visible).ToList()

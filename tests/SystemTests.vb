@@ -20,3 +20,50 @@ Public Class SystemTests
         End Try
     End Sub
 End Class
+
+Public Class DialogTests
+    <Fact>
+    Public Sub RenameShowsOnSceneAndSaveMenuAndIsKept()
+        FreshFolder()
+        Dim f = OpenForm1()
+        Try
+            UiDialogs(Sub() f.ReNamePre1.PerformClick(), Fill("TextName", "Stage"), Click("OK"))
+            Assert.Equal("Stage", Ui(Function() f.sysSetPre1.Text))
+            Assert.Equal("Stage", Ui(Function() f.saveToMcu1.Text))
+            UiDialogs(Sub() f.ReNamePre1.PerformClick(), Fill("TextName", "Other"), Click("Cancel"))
+            Assert.Equal("Stage", Ui(Function() f.sysSetPre1.Text))
+            Assert.Contains("sysSetPre1.Text=Stage/会议", File.ReadAllText("Resources/save.save"))
+        Finally
+            DisposeForm1()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ChineseIsShownAndKeptForTheNextStart()
+        FreshFolder()
+        Dim f = OpenForm1()
+        Ui(Sub() f.LanguageChn.PerformClick())
+        Assert.Equal("路由", Ui(Function() f.BtRoute.Text))
+        DisposeForm1()
+        f = OpenForm1()
+        Try
+            Assert.Equal("路由", Ui(Function() f.BtRoute.Text))
+            Assert.True(Ui(Function() f.LanguageChn.Checked))
+        Finally
+            DisposeForm1()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AboutOpensAndItsButtonClosesIt()
+        FreshFolder()
+        Dim f = OpenForm1()
+        Try
+            UiDialogs(Sub() f.AboutToolStripMenuItem.PerformClick(),
+                      Function() TelmeMex.My.MyProject.Forms.About.Visible, Click("确定"))
+            Assert.False(Ui(Function() TelmeMex.My.MyProject.Forms.About.Visible))
+        Finally
+            DisposeForm1()
+        End Try
+    End Sub
+End Class
