@@ -463,7 +463,7 @@ Partial Public Class Form1
             showTongBuSw = 0
             Me.Invoke(New showData(AddressOf closeTongBu))
             zDebug("同步完成，更新曲线")
-            selectPeq(PeqChN)
+            If PeqChN <= PeqChNMax Then selectPeq(PeqChN)
         End If
     End Sub
 

@@ -342,7 +342,8 @@ Partial Public Class Form1
                     TabPagePeqPictureBox.Refresh() 'tab页面的PEQPIC
                 End If
             Case 1
-                sendOutEqData(PeqChN, PeqEqN)
+                ' PeqChN 100 (set by setTestMode) means no channel is selected, so there is none to send.
+                If PeqChN <= PeqChNMax Then sendOutEqData(PeqChN, PeqEqN)
             Case 2
                 sendResetAllOutEqData(PeqChN)
             Case 3

@@ -533,7 +533,7 @@ Partial Public Class Form1
                     ' again with the channel kept in PeqChN.
                     If s = 2 Then
                         TongBu.Close()
-                        selectPeq(PeqChN)
+                        If PeqChN <= PeqChNMax Then selectPeq(PeqChN)
                     End If
                 Case &H1
 

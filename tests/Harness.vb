@@ -7,12 +7,20 @@ Imports System.Threading
 ''' </summary>
 Public Module Harness
     Private uiControl As Control
+    Private ReadOnly uiErrors As New List(Of Exception)
     Private Const Flags As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
 
     Private Sub EnsureUi()
         If uiControl IsNot Nothing Then Exit Sub
         Dim ready As New ManualResetEvent(False)
         Dim t As New Thread(Sub()
+                                ' What the program would show in an error dialog fails the test instead.
+                                Application.SetUnhandledExceptionMode(UnhandledExceptionMode.CatchException)
+                                AddHandler Application.ThreadException, Sub(s, e)
+                                                                            SyncLock uiErrors
+                                                                                uiErrors.Add(e.Exception)
+                                                                            End SyncLock
+                                                                        End Sub
                                 uiControl = New Control()
                                 uiControl.CreateControl()
                                 ready.Set()
@@ -39,15 +47,14 @@ Public Module Harness
     ''' thread, in order, until the step returns True. Fails if a step never got its turn.
     ''' </summary>
     Public Sub UiDialogs(open As Action, ParamArray steps As Func(Of Boolean)())
-        Dim done As Boolean, finished As Integer
+        Dim opened As Boolean, finished As Integer
         Dim worker As New Thread(Sub()
                                      Dim giveUp = DateTime.Now.AddSeconds(20)
                                      For Each s In steps
                                          While Not Passes(s)
-                                             If done Then Exit Sub
                                              If DateTime.Now > giveUp Then
                                                  ' A step that never comes closes the dialogs, so the test fails instead of hanging.
-                                                 While Not done
+                                                 While Not opened
                                                      Ui(Sub() OpenDialogs().ForEach(Sub(d) d.BeginInvoke(New Action(AddressOf d.Close))))
                                                      Thread.Sleep(500)
                                                  End While
@@ -61,7 +68,7 @@ Public Module Harness
         worker.IsBackground = True
         worker.Start()
         Ui(open)
-        done = True
+        opened = True
         worker.Join()
         Assert.Equal(steps.Length, finished)
     End Sub
@@ -155,7 +162,39 @@ Public Module Harness
 
     ''' <summary>Disposes Form1 without the exit dialog, so the next test gets a new one.</summary>
     Public Sub DisposeForm1()
+        CloseLinks(Ui(Function() TelmeMex.My.MyProject.Forms.Form1))
         Ui(Sub() TelmeMex.My.MyProject.Forms.Form1.Dispose())
+        NoErrorShown()
+    End Sub
+
+    ''' <summary>Fails if an event handler threw since the last check (the user would have seen an error dialog).</summary>
+    Public Sub NoErrorShown()
+        SyncLock uiErrors
+            Dim errors = String.Join(Environment.NewLine, uiErrors)
+            uiErrors.Clear()
+            Assert.Equal("", errors)
+        End SyncLock
+    End Sub
+
+    ''' <summary>Closes Form1's USB and WiFi links, as the end of the program does.</summary>
+    Public Sub CloseLinks(f As TelmeMex.Form1)
+        Ui(Sub()
+               CallPrivate(f, "usbClose")
+               ' The socket itself, as the end of the process closes it; WiFiClose needs a live form.
+               f.GetType().GetField("RxStop", Flags).SetValue(f, True)
+               Dim socket = CType(Field(f, "mySocket"), Net.Sockets.Socket)
+               If socket IsNot Nothing Then socket.Close()
+               ' The exit countdown keeps ticking after its dialog closes; in the program the process has ended by then.
+               TelmeMex.My.MyProject.Forms.CloseWindow.Timer1.Stop()
+           End Sub)
+    End Sub
+
+    ''' <summary>Setting, WiFi, as a user chooses it (unless the last start kept it); waits until the sync has filled the screen.</summary>
+    Public Sub ConnectWiFi(f As TelmeMex.Form1)
+        Ui(Sub() If Not f.MenuSetWiFi.Checked Then f.MenuSetWiFi.PerformClick())
+        WaitFor(Function() f.LabelMsg.Text = "Connect Success")
+        Assert.Equal("Connect Success", Ui(Function() f.LabelMsg.Text))
+        Assert.True(WaitFor(Function() Not TelmeMex.My.MyProject.Forms.TongBu.Visible AndAlso CInt(Field(f, "WiFiPollingSendSw")) = 1))
     End Sub
 
     Public Function Field(o As Object, name As String) As Object
