@@ -50,6 +50,7 @@ Public Class Box
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        If Environment.GetEnvironmentVariable("BOX_LOG") IsNot Nothing Then SyncLock lines : File.AppendAllLines("/tmp/box.log", lines.Where(Function(l) Not l.Contains("0000 01 01 0"))) : End SyncLock
         If Not proc.HasExited Then proc.Kill()
         proc.WaitForExit()
     End Sub

@@ -82,7 +82,7 @@ Public Module Harness
     End Function
 
     Private Function OpenDialogs() As List(Of Form)
-        Return Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso f.Visible).ToList()
+        Return Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible AndAlso Not TypeOf f Is TelmeMex.Form1).ToList()
     End Function
 
     ''' <summary>Step: clicks the button with this text on an open dialog (after the step returns).</summary>
