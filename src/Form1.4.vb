@@ -304,8 +304,8 @@ Partial Public Class Form1
 
                     End If
                 Else
-                    ' Only one frame is in flight at a time. The flag drops to 0 here, and only
-                    ' showRdataTure sets it back to 1 after a reply.
+                    ' Only one frame is in flight at a time. The flag drops to 0 here, and
+                    ' showRdataTure sets it back to 1 after a reply, readFuc after a read timeout.
                     If SendDataOkFlag = 1 Then
                         SendDataOkFlag = 0
                         SendData1(usbToMcuData(0))
@@ -452,6 +452,7 @@ Partial Public Class Form1
                     Case 3 '/* 读取超时，未读取到数据 3 */
                         HID.transferInProgress = 0
                         zDebug("读取超时")
+                        SendDataOkFlag = 1
                     Case 4 '调用 MyDeviceRemoved 退出 CloseCommunications函数
                         HID.transferInProgress = 0
                         zDebug("异常")
