@@ -194,8 +194,13 @@ Public Module Harness
         Ui(Sub() If Not f.MenuSetWiFi.Checked Then f.MenuSetWiFi.PerformClick())
         WaitFor(Function() f.LabelMsg.Text = "Connect Success")
         Assert.Equal("Connect Success", Ui(Function() f.LabelMsg.Text))
-        Assert.True(WaitFor(Function() Not TelmeMex.My.MyProject.Forms.TongBu.Visible AndAlso CInt(Field(f, "WiFiPollingSendSw")) = 1))
+        Assert.True(WaitFor(Function() SyncDone(f) AndAlso CInt(Field(f, "WiFiPollingSendSw")) = 1))
     End Sub
+
+    ''' <summary>The sync window has been asked for, has opened and has closed again.</summary>
+    Public Function SyncDone(f As TelmeMex.Form1) As Boolean
+        Return CInt(Field(f, "showTongBuSw")) = 0 AndAlso Not TelmeMex.My.MyProject.Forms.TongBu.Visible AndAlso f.Enabled
+    End Function
 
     Public Function Field(o As Object, name As String) As Object
         Return o.GetType().GetField(name, Flags).GetValue(o)

@@ -15,7 +15,7 @@ Public Class UsbTests
                 Assert.True(WaitFor(Function() CType(Field(f, "GainText"), TextBox())(1).Text = "-4.5", 20))
                 Assert.True(box.Saw("RX usb 0000 01 01 0"))
                 ' The polls bring in the rest of the sync, which then closes its window.
-                Assert.True(WaitFor(Function() Not TelmeMex.My.MyProject.Forms.TongBu.Visible AndAlso f.Enabled, 60))
+                Assert.True(WaitFor(Function() SyncDone(f), 60))
                 Ui(Sub()
                        f.BtGain.PerformClick()
                        f.Button18.PerformClick()
