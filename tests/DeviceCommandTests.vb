@@ -18,20 +18,14 @@ Public Class DeviceCommandTests
 
     <Fact>
     Public Sub ASpeakerPresetLoadsAndReachesTheDevice()
-        FreshFolder()
-        Dim exeDir = Path.GetDirectoryName(GetType(TelmeMex.Form1).Assembly.Location)
-        Directory.CreateDirectory("Resources")
-        File.Copy(Path.Combine(exeDir, "Resources", "HQ2.speaker"), "Resources/HQ2.speaker")
-        Using box As New Box()
-            Dim f = OpenForm1()
-            Try
-                ConnectWiFi(f)
-                UiDialogs(Sub() f.HQ2ToolStripMenuItem.PerformClick(), Message("Set HQ2？", "Yes"))
-                Assert.True(box.Saw("RX wifi 0044 00 03 15 10 1"))
-                Assert.True(box.Saw("RX wifi 005C 00 04 20 0 20000 0"))
-            Finally
-                DisposeForm1()
-            End Try
-        End Using
+        Connected(Sub(f, box)
+                      UiDialogs(Sub() f.HQ2ToolStripMenuItem.PerformClick(), Message("Set HQ2？", "Yes"))
+                      Assert.True(box.Saw("RX wifi 0044 00 03 15 10 1"))
+                      Assert.True(box.Saw("RX wifi 005C 00 04 20 0 20000 0"))
+                  End Sub, Sub(box)
+                               Dim exeDir = Path.GetDirectoryName(GetType(TelmeMex.Form1).Assembly.Location)
+                               Directory.CreateDirectory("Resources")
+                               File.Copy(Path.Combine(exeDir, "Resources", "HQ2.speaker"), "Resources/HQ2.speaker")
+                           End Sub)
     End Sub
 End Class

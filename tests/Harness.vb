@@ -90,14 +90,24 @@ Public Module Harness
         Return Function()
                    For Each f In OpenDialogs()
                        Dim b = FindButton(f, text)
-                       If b IsNot Nothing Then
-                           f.BeginInvoke(New Action(AddressOf b.PerformClick))
-                           Return True
-                       End If
+                       If b IsNot Nothing Then ClickLater(b) : Return True
                    Next
                    Return False
                End Function
     End Function
+
+    ''' <summary>Step: clicks the button that button() finds (after the step returns).</summary>
+    Public Function Press(button As Func(Of Button)) As Func(Of Boolean)
+        Return Function()
+                   ClickLater(button())
+                   Return True
+               End Function
+    End Function
+
+    ' Later, so a dialog the click opens does not hold up the step.
+    Private Sub ClickLater(b As Button)
+        b.BeginInvoke(New Action(AddressOf b.PerformClick))
+    End Sub
 
     ''' <summary>Step: types value into the named text box of an open dialog.</summary>
     Public Function Fill(name As String, value As String) As Func(Of Boolean)
@@ -116,8 +126,7 @@ Public Module Harness
                    For Each f In OpenDialogs()
                        Dim field = f.GetType().GetField("msgbox_text", Flags)
                        If field IsNot Nothing AndAlso CStr(field.GetValue(f)) = text Then
-                           Dim b = FindButton(f, button)
-                           f.BeginInvoke(New Action(AddressOf b.PerformClick))
+                           ClickLater(FindButton(f, button))
                            Return True
                        End If
                    Next
@@ -195,6 +204,25 @@ Public Module Harness
         WaitFor(Function() f.LabelMsg.Text = "Connect Success")
         Assert.Equal("Connect Success", Ui(Function() f.LabelMsg.Text))
         Assert.True(WaitFor(Function() SyncDone(f) AndAlso CInt(Field(f, "WiFiPollingSendSw")) = 1))
+    End Sub
+
+    ''' <summary>
+    ''' A first start in an empty folder, connected over WiFi to a fresh device stand-in; beforeStart
+    ''' runs once the stand-in is up and before Form1 loads (to preset its registers). Form1 and the
+    ''' stand-in are closed afterwards.
+    ''' </summary>
+    Public Sub Connected(test As Action(Of TelmeMex.Form1, Box), Optional beforeStart As Action(Of Box) = Nothing)
+        FreshFolder()
+        Using box As New Box()
+            If beforeStart IsNot Nothing Then beforeStart(box)
+            Dim f = OpenForm1()
+            Try
+                ConnectWiFi(f)
+                test(f, box)
+            Finally
+                DisposeForm1()
+            End Try
+        End Using
     End Sub
 
     ''' <summary>The sync window has been asked for, has opened and has closed again.</summary>

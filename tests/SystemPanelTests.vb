@@ -1,82 +1,53 @@
 Public Class SystemPanelTests
     <Fact>
     Public Sub ASceneAsksThenIsRecalledAndHighlighted()
-        FreshFolder()
-        Using box As New Box()
-            Dim f = OpenForm1()
-            Try
-                ConnectWiFi(f)
-                UiDialogs(Sub() f.sysSetPre5.PerformClick(), Message("Set User Pre1？", "Yes"))
-                Assert.True(box.Saw("RX wifi 0368 00 01 4"))
-                Assert.True(WaitFor(Function() CInt(Field(f, "currentMode")) = 4))
-            Finally
-                DisposeForm1()
-            End Try
-        End Using
+        Connected(Sub(f, box)
+                      UiDialogs(Sub() f.sysSetPre5.PerformClick(), Message("Set User Pre1？", "Yes"))
+                      Assert.True(box.Saw("RX wifi 0368 00 01 4"))
+                      Assert.True(WaitFor(Function() CInt(Field(f, "currentMode")) = 4))
+                  End Sub)
     End Sub
 
     <Fact>
     Public Sub PowerOffAsksFirstAndPowerOnDoesNot()
-        FreshFolder()
-        Using box As New Box()
-            Dim f = OpenForm1()
-            Try
-                ConnectWiFi(f)
-                UiDialogs(Sub() f.PowerBt.PerformClick(), Message("Do you need to power off?", "Yes"))
-                Assert.True(box.Saw("RX wifi 0602 00 01 0"))
-                Assert.True(WaitFor(Function() CInt(Field(f, "PowerFlag")) = 0))
-                Ui(Sub() f.PowerBt.PerformClick())
-                Assert.True(box.Saw("RX wifi 0602 00 01 1"))
-            Finally
-                DisposeForm1()
-            End Try
-        End Using
+        Connected(Sub(f, box)
+                      UiDialogs(Sub() f.PowerBt.PerformClick(), Message("Do you need to power off?", "Yes"))
+                      Assert.True(box.Saw("RX wifi 0602 00 01 0"))
+                      Assert.True(WaitFor(Function() CInt(Field(f, "PowerFlag")) = 0))
+                      Ui(Sub() f.PowerBt.PerformClick())
+                      Assert.True(box.Saw("RX wifi 0602 00 01 1"))
+                  End Sub)
     End Sub
 
     <Fact>
     Public Sub ResetAsksThenTheScreenResyncs()
-        FreshFolder()
-        Using box As New Box()
-            box.Preset(&H21, -4.5F)
-            Dim f = OpenForm1()
-            Try
-                ConnectWiFi(f)
-                Dim gain1 = Function() CType(Field(f, "GainText"), TextBox())(1).Text
-                Assert.True(WaitFor(Function() gain1() = "-4.5"))
-                UiDialogs(Sub() f.sysResetBt.PerformClick(), Message("Reset All?", "Yes"))
-                Assert.True(box.Saw("RX wifi 0002 01 01 1"))
-                WaitFor(Function() gain1() = "0.0")
-                Assert.Equal("0.0", Ui(gain1))
-            Finally
-                DisposeForm1()
-            End Try
-        End Using
+        Connected(Sub(f, box)
+                      Dim gain1 = Function() CType(Field(f, "GainText"), TextBox())(1).Text
+                      Assert.True(WaitFor(Function() gain1() = "-4.5"))
+                      UiDialogs(Sub() f.sysResetBt.PerformClick(), Message("Reset All?", "Yes"))
+                      Assert.True(box.Saw("RX wifi 0002 01 01 1"))
+                      WaitFor(Function() gain1() = "0.0")
+                      Assert.Equal("0.0", Ui(gain1))
+                  End Sub, Sub(box) box.Preset(&H21, -4.5F))
     End Sub
 
     <Fact>
     Public Sub AdvancedModeNeedsItsPasswordAndTellsTheDevice()
-        FreshFolder()
-        Using box As New Box()
-            Dim f = OpenForm1()
-            Try
-                ConnectWiFi(f)
-                UiDialogs(Sub() f.BtTestMode.PerformClick(),
-                          Message("进入高级模式后，请慎用高低切及Bypass选项，否则可能造成扬声器永久损坏！", "Yes"),
-                          Message("再次确认是否了解并进入高级模式？", "Yes"))
-                Assert.True(Ui(Function() f.PanelTestModeSn.Visible))
-                Ui(Sub() f.TextBoxTestModeSn.Text = "wrong")
-                UiDialogs(Sub() f.BtTestModeSnOK.PerformClick(), Message("PassWords Error!"))
-                Ui(Sub()
-                       f.TextBoxTestModeSn.Text = "hivipro"
-                       f.BtTestModeSnOK.PerformClick()
-                   End Sub)
-                Assert.True(box.Saw("RX wifi 0610 00 01 1"))
-                Ui(Sub() f.BtTestMode.PerformClick())
-                Assert.True(box.Saw("RX wifi 0610 00 01 0"))
-            Finally
-                DisposeForm1()
-            End Try
-        End Using
+        Connected(Sub(f, box)
+                      UiDialogs(Sub() f.BtTestMode.PerformClick(),
+                                Message("进入高级模式后，请慎用高低切及Bypass选项，否则可能造成扬声器永久损坏！", "Yes"),
+                                Message("再次确认是否了解并进入高级模式？", "Yes"))
+                      Assert.True(Ui(Function() f.PanelTestModeSn.Visible))
+                      Ui(Sub() f.TextBoxTestModeSn.Text = "wrong")
+                      UiDialogs(Sub() f.BtTestModeSnOK.PerformClick(), Message("PassWords Error!"))
+                      Ui(Sub()
+                             f.TextBoxTestModeSn.Text = "hivipro"
+                             f.BtTestModeSnOK.PerformClick()
+                         End Sub)
+                      Assert.True(box.Saw("RX wifi 0610 00 01 1"))
+                      Ui(Sub() f.BtTestMode.PerformClick())
+                      Assert.True(box.Saw("RX wifi 0610 00 01 0"))
+                  End Sub)
     End Sub
 
     <Fact>
@@ -109,17 +80,10 @@ Public Class SystemPanelTests
 
     <Fact>
     Public Sub UsbWiFiSelectGoesToTheDevice()
-        FreshFolder()
-        Using box As New Box()
-            Dim f = OpenForm1()
-            Try
-                ConnectWiFi(f)
-                Ui(Sub() f.UsbWiFiSelect.SelectedIndex = 1)
-                Assert.True(box.Saw("RX wifi 0605 00 01 1"))
-            Finally
-                DisposeForm1()
-            End Try
-        End Using
+        Connected(Sub(f, box)
+                      Ui(Sub() f.UsbWiFiSelect.SelectedIndex = 1)
+                      Assert.True(box.Saw("RX wifi 0605 00 01 1"))
+                  End Sub)
     End Sub
 
     <Fact>

@@ -27,22 +27,17 @@ Public Class SystemTests
         Try
             Ui(Sub() f.WriteSaveFile("userSn", "1234"))
             Dim lock = Function() TelmeMex.My.MyProject.Forms.Lock
-            Dim press = Function(b As Func(Of Button)) New Func(Of Boolean)(Function()
-                                                                                 Dim button = b()
-                                                                                 button.BeginInvoke(New Action(AddressOf button.PerformClick))
-                                                                                 Return True
-                                                                             End Function)
             UiDialogs(Sub() f.sysLockBt.PerformClick(),
-                      Function() lock().Visible, press(Function() lock().ChangePassWordBt),
+                      Function() lock().Visible, Press(Function() lock().ChangePassWordBt),
                       Fill("TextBoxOldSn", "9999"), Fill("TextBoxNewSn0", "5678"), Fill("TextBoxNewSn1", "5678"),
-                      press(Function() lock().ButtonChangeOK), Message("Old PassWords Error!"),
+                      Press(Function() lock().ButtonChangeOK), Message("Old PassWords Error!"),
                       Fill("TextBoxOldSn", "1234"), Fill("TextBoxNewSn0", "567"),
-                      press(Function() lock().ButtonChangeOK), Message("New PassWords must 4 bytes!"),
+                      Press(Function() lock().ButtonChangeOK), Message("New PassWords must 4 bytes!"),
                       Fill("TextBoxNewSn0", "5678"), Fill("TextBoxNewSn1", "5679"),
-                      press(Function() lock().ButtonChangeOK), Message("Two new passwords are different!"),
+                      Press(Function() lock().ButtonChangeOK), Message("Two new passwords are different!"),
                       Fill("TextBoxNewSn1", "5678"),
-                      press(Function() lock().ButtonChangeOK), Message("Change passwords are succeeded!"),
-                      Fill("TextSn", "5678"), press(Function() lock().UnLockBt))
+                      Press(Function() lock().ButtonChangeOK), Message("Change passwords are succeeded!"),
+                      Fill("TextSn", "5678"), Press(Function() lock().UnLockBt))
             Assert.True(Ui(Function() f.Enabled))
             Assert.Contains("userSn=5678", File.ReadAllText("Resources/save.save"))
         Finally

@@ -1,22 +1,14 @@
 Public Class WiFiTests
     <Fact>
     Public Sub ConnectsSyncsAndShowsTheBoxValues()
-        FreshFolder()
-        Using box As New Box()
-            box.Preset(&H20, -7.5F)
-            Dim f = OpenForm1()
-            Try
-                ConnectWiFi(f)
-                Assert.True(box.Saw("RX wifi 0600 00 01 0"))
-                Assert.True(box.Saw("RX wifi 0000 01 01 1"))
-                Assert.Equal(Drawing.Color.LimeGreen, Ui(Function() f.LabelMsg.ForeColor))
-                Assert.Contains("HF3380d", Ui(Function() f.DeviceInfo.Text))
-                Assert.True(WaitFor(Function() CType(Field(f, "GainText"), TextBox())(0).Text = "-7.5"))
-                Assert.True(box.Saw("RX wifi 0000 01 01 0"))
-            Finally
-                DisposeForm1()
-            End Try
-        End Using
+        Connected(Sub(f, box)
+                      Assert.True(box.Saw("RX wifi 0600 00 01 0"))
+                      Assert.True(box.Saw("RX wifi 0000 01 01 1"))
+                      Assert.Equal(Drawing.Color.LimeGreen, Ui(Function() f.LabelMsg.ForeColor))
+                      Assert.Contains("HF3380d", Ui(Function() f.DeviceInfo.Text))
+                      Assert.True(WaitFor(Function() CType(Field(f, "GainText"), TextBox())(0).Text = "-7.5"))
+                      Assert.True(box.Saw("RX wifi 0000 01 01 0"))
+                  End Sub, Sub(box) box.Preset(&H20, -7.5F))
     End Sub
 End Class
 
