@@ -224,8 +224,8 @@ Partial Public Class Form1
         AddHandler PeqEqDataLPFc.ValueChanged, AddressOf PeqEqDataFc_ValueChanged
         AddHandler PeqEqDataHPFc.GotFocus, AddressOf PeqEqDataFc_GotFocus
         AddHandler PeqEqDataLPFc.GotFocus, AddressOf PeqEqDataFc_GotFocus
-        AddHandler PeqEqDataHPFilter.TextChanged, AddressOf PeqEqDataFc_ValueChanged
-        AddHandler PeqEqDataLPFilter.TextChanged, AddressOf PeqEqDataFc_ValueChanged
+        AddHandler PeqEqDataHPFilter.SelectedIndexChanged, AddressOf PeqEqDataFc_ValueChanged
+        AddHandler PeqEqDataLPFilter.SelectedIndexChanged, AddressOf PeqEqDataFc_ValueChanged
         AddHandler PeqEqDataHPFilter.GotFocus, AddressOf PeqEqDataFc_GotFocus
         AddHandler PeqEqDataLPFilter.GotFocus, AddressOf PeqEqDataFc_GotFocus
 

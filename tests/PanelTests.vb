@@ -32,20 +32,55 @@ Public Class PanelTests
     End Sub
 
     <Fact>
+    Public Sub GainKnobDragWheelAndAllReachTheDevice()
+        Connected(Sub(f, box)
+                      ' Dragging input B's knob 20 px down lowers its gain; the value goes out on release.
+                      Dim dragged = Ui(Function()
+                                           f.BtGain.PerformClick()
+                                           CallPrivate(f.Button16, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+                                           CallPrivate(f.Button16, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, 5, 25, 0))
+                                           CallPrivate(f.Button16, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, 25, 0))
+                                           Return f.TextBox1.Text
+                                       End Function)
+                      Assert.True(CSng(dragged) < 0)
+                      Assert.True(box.Saw("RX wifi 0021 00 01 " & dragged))
+                      ' All shows the device's -7 dB; a click on its knob then the wheel steps it by 0.1.
+                      Assert.Equal("-7.0", Ui(Function() f.GainTextAll.Text))
+                      Ui(Sub()
+                             CallPrivate(f.GainBtAll, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+                             CallPrivate(f.GainBtAll, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+                             CallPrivate(f.GainBtAll, "OnMouseWheel", New MouseEventArgs(MouseButtons.None, 0, 5, 5, -120))
+                         End Sub)
+                      Assert.True(box.Saw("RX wifi 0369 00 01 -7.1"))
+                      Ui(Sub() f.GainMuteBtAll.PerformClick())
+                      Assert.True(box.Saw("RX wifi 036A 00 01 1"))
+                  End Sub, Sub(box) box.Preset(&H369, -7))
+    End Sub
+
+    <Fact>
     Public Sub DelayIsSentInMillisecondsWhateverTheUnit()
         Connected(Sub(f, box)
+                      ' Delays shown from the device are not sent back; edits count once that has settled.
+                      Assert.True(WaitFor(Function() CInt(Field(f, "DelayChangeFlag")) = 0))
                       Ui(Sub()
                              f.BtDelay.PerformClick()
                              f.NumericUpDown36.Value = 12.5D
                          End Sub)
                       Assert.True(box.Saw("RX wifi 0039 00 01 12.5"))
+                      Assert.Equal(20D, Ui(Function() f.NumericUpDown37.Value))
                       ' Metres: the shown value is rescaled without a send, and a value in metres goes out in ms.
                       Ui(Sub() f.sysDelayUnit.SelectedIndex = 1)
                       Assert.Equal(4.26D, Ui(Function() f.NumericUpDown36.Value))
                       Assert.True(WaitFor(Function() CInt(Field(f, "DelayChangeFlag")) = 0))
                       Ui(Sub() f.NumericUpDown36.Value = 3.41D)
                       Assert.True(box.Saw("RX wifi 0039 00 01 10"))
-                  End Sub)
+                      ' Feet: the delay the device reported (20 ms) is shown as 22.38 ft.
+                      Ui(Sub() f.sysDelayUnit.SelectedIndex = 2)
+                      Assert.Equal(22.38D, Ui(Function() f.NumericUpDown37.Value))
+                      Assert.True(WaitFor(Function() CInt(Field(f, "DelayChangeFlag")) = 0))
+                      Ui(Sub() f.NumericUpDown36.Value = 22.38D)
+                      Assert.True(box.Saw("RX wifi 0039 00 01 20.004"))
+                  End Sub, Sub(box) box.Preset(&H3A, 20))
     End Sub
 
     <Fact>
@@ -82,5 +117,73 @@ Public Class PanelTests
                       Assert.True(box.Saw("RX wifi 0047 00 03 3 "))
                       Assert.True(WaitFor(Function() CType(Field(f, "VolLevel"), Single())(1) > -20))
                   End Sub, Sub(box) box.Preset(881, -10))
+    End Sub
+    <Fact>
+    Public Sub PeqCurveDragSetsFrequencyGainAndQ()
+        Connected(Sub(f, box)
+                      ' Output B is channel 5: band 0 at 5 * 96 + 96 (0240), as the device reported it.
+                      Ui(Sub() f.BtOutputB.PerformClick())
+                      Assert.True(WaitFor(Function() Not CBool(Field(f, "selectPeqChInitFlag"))))
+                      Assert.Equal({1500D, 2D, 3D}, Ui(Function() {f.NumericUpDown129.Value, f.NumericUpDown127.Value, f.NumericUpDown132.Value}))
+                      Dim before = Ui(Function() New Drawing.Bitmap(f.PictureBox18.Image))
+                      ' Left drag: right and up raises Fc and gain.
+                      Drag(f, 1, 40, -30)
+                      Dim fc = Ui(Function() f.NumericUpDown129.Value)
+                      Dim gain = Ui(Function() f.NumericUpDown132.Value)
+                      Assert.True(fc > 1500 And gain > 3)
+                      Assert.True(box.Saw("RX wifi 0240 00 06 1 " & fc & " 2 " & gain & " 0 0"))
+                      ' The curve is redrawn with the band's point where it now is.
+                      Dim p = Ui(Function() CType(Field(f, "PeqEqP"), Drawing.PointF())(0))
+                      Assert.NotEqual(before.GetPixel(CInt(p.X), CInt(p.Y)), Ui(Function() CType(f.PictureBox18.Image, Drawing.Bitmap).GetPixel(CInt(p.X), CInt(p.Y))))
+                      ' Right drag: 5 px left raises Q by 0.5.
+                      Drag(f, 3, -5, 0)
+                      Assert.True(box.Saw("RX wifi 0240 00 06 1 " & fc & " 2.5 " & gain & " 0 0"))
+                  End Sub, Sub(box) box.Preset(&H240, 1, 1500, 2, 3, 0, 0))
+    End Sub
+
+    ' Presses the mouse button on band 0's point of the PEQ curve and moves it by dx, dy, as a user does.
+    Private Sub Drag(f As TelmeMex.Form1, button As Integer, dx As Integer, dy As Integer)
+        Dim p = Ui(Function()
+                       Dim q = CType(Field(f, "PeqEqP"), Drawing.PointF())(0)
+                       Return f.PictureBox18.PointToScreen(New Drawing.Point(CInt(q.X), CInt(q.Y)))
+                   End Function)
+        For Each args In {"mousemove " & p.X & " " & p.Y, "mousedown " & button, "mousemove " & (p.X + dx) & " " & (p.Y + dy), "mouseup " & button}
+            Process.Start("xdotool", args).WaitForExit()
+            Threading.Thread.Sleep(300)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub HighPassBypassAndResetAllPeqs()
+        Connected(Sub(f, box)
+                      ' Output B's high-pass is at (5 - 4) * 4 + 80 (0054): frequency and slope.
+                      Ui(Sub() f.BtOutputB.PerformClick())
+                      Assert.True(WaitFor(Function() Not CBool(Field(f, "selectPeqChInitFlag"))))
+                      Assert.Equal({1200D, 2D}, Ui(Function() {f.NumericUpDown135.Value, CDec(f.ComboBox5.SelectedIndex)}))
+                      Ui(Sub()
+                             f.NumericUpDown135.Focus()
+                             f.NumericUpDown135.Value = 2000
+                         End Sub)
+                      Assert.True(box.Saw("RX wifi 0054 00 02 2000 2"))
+                      Ui(Sub() f.ComboBox5.SelectedIndex = 1)
+                      Assert.True(box.Saw("RX wifi 0054 00 02 2000 1"))
+                      Ui(Sub() f.Button104.PerformClick())
+                      Assert.True(box.Saw("RX wifi 0365 00 01 1"))
+                      ' Reset All PEQs asks first, flattens the bands on screen and tells the device.
+                      Ui(Sub() f.NumericUpDown132.Value = 5)
+                      UiDialogs(Sub() f.Button105.PerformClick(), Message("Reset All PEQs to Flat?", "Yes"))
+                      Assert.True(box.Saw("RX wifi 0003 01 01 5"))
+                      Assert.Equal(0D, Ui(Function() f.NumericUpDown132.Value))
+                  End Sub, Sub(box) box.Preset(&H54, 1200, 2))
+    End Sub
+
+    <Fact>
+    Public Sub BridgeReportedByTheDeviceLocksTheMatrix()
+        Connected(Sub(f, box)
+                      ' Bridged A/B keeps cells 0, 4, 9 and 13 on; the others are switched off and locked.
+                      Ui(Sub() f.BtRoute.PerformClick())
+                      Assert.Equal({"ON", "OFF"}, Ui(Function() {f.Button7.Text, f.Button6.Text}))
+                      Assert.False(Ui(Function() f.Button6.Enabled))
+                  End Sub, Sub(box) box.Preset(&H604, 1))
     End Sub
 End Class
