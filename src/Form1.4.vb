@@ -531,8 +531,10 @@ Partial Public Class Form1
             Select Case addr
                 Case &H0
                     ' Address 0 with value 2 ends a sync: TongBu closes and selectPeq is called
-                    ' again with the channel kept in PeqChN.
+                    ' again with the channel kept in PeqChN. A sync that ends before TimerForWiFi
+                    ' has opened TongBu cancels the open, or the window would stay up for good.
                     If s = 2 Then
+                        If showTongBuSw = 1 Then showTongBuSw = 0
                         TongBu.Close()
                         If PeqChN <= PeqChNMax Then selectPeq(PeqChN)
                     End If
