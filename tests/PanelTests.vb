@@ -87,9 +87,7 @@ Public Class PanelTests
     Public Sub PeqBandGoesToItsChannelAndToTheLinkedOne()
         Connected(Sub(f, box)
                       ' Input B is channel 1; band 0 of channel c is at 96 * c + 96, six values.
-                      Ui(Sub() f.BtInputB.PerformClick())
-                      ' Loading the channel's values is the first change, and is not sent.
-                      Assert.True(WaitFor(Function() Not CBool(Field(f, "selectPeqChInitFlag"))))
+                      SelectPeqChannel(f, f.BtInputB)
                       Ui(Sub() f.NumericUpDown129.Value = 1000)
                       Assert.True(box.Saw("RX wifi 00C0 00 06 1 1000"))
                       ' Linking channels 1 and 2 (same group) sends an edit to both; channel 3 stays unlinked.
@@ -122,8 +120,7 @@ Public Class PanelTests
     Public Sub PeqCurveDragSetsFrequencyGainAndQ()
         Connected(Sub(f, box)
                       ' Output B is channel 5: band 0 at 5 * 96 + 96 (0240), as the device reported it.
-                      Ui(Sub() f.BtOutputB.PerformClick())
-                      Assert.True(WaitFor(Function() Not CBool(Field(f, "selectPeqChInitFlag"))))
+                      SelectPeqChannel(f, f.BtOutputB)
                       Assert.Equal({1500D, 2D, 3D}, Ui(Function() {f.NumericUpDown129.Value, f.NumericUpDown127.Value, f.NumericUpDown132.Value}))
                       Dim before = Ui(Function() New Drawing.Bitmap(f.PictureBox18.Image))
                       ' Left drag: right and up raises Fc and gain.
@@ -139,6 +136,12 @@ Public Class PanelTests
                       Drag(f, 3, -5, 0)
                       Assert.True(box.Saw("RX wifi 0240 00 06 1 " & fc & " 2.5 " & gain & " 0 0"))
                   End Sub, Sub(box) box.Preset(&H240, 1, 1500, 2, 3, 0, 0))
+    End Sub
+
+    ' Shows the channel's PEQ; loading its values is the first change and is not sent, so this waits until that has passed.
+    Private Sub SelectPeqChannel(f As TelmeMex.Form1, channel As Button)
+        Ui(Sub() channel.PerformClick())
+        Assert.True(WaitFor(Function() Not CBool(Field(f, "selectPeqChInitFlag"))))
     End Sub
 
     ' Presses the mouse button on band 0's point of the PEQ curve and moves it by dx, dy, as a user does.
@@ -157,8 +160,7 @@ Public Class PanelTests
     Public Sub HighPassBypassAndResetAllPeqs()
         Connected(Sub(f, box)
                       ' Output B's high-pass is at (5 - 4) * 4 + 80 (0054): frequency and slope.
-                      Ui(Sub() f.BtOutputB.PerformClick())
-                      Assert.True(WaitFor(Function() Not CBool(Field(f, "selectPeqChInitFlag"))))
+                      SelectPeqChannel(f, f.BtOutputB)
                       Assert.Equal({1200D, 2D}, Ui(Function() {f.NumericUpDown135.Value, CDec(f.ComboBox5.SelectedIndex)}))
                       Ui(Sub()
                              f.NumericUpDown135.Focus()
