@@ -41,19 +41,19 @@ Partial Public Class Form1
                 If (PeqEqN < UBound(PeqEqP) + 1) Then LabelStatusShow(PeqEqDataFc(PeqEqN))
             End If
 
-            ' 312 is the plot height used by the gain mapping below. Clamping Y keeps the derived
+            ' H is the plot height the curve is drawn with (initPeq). Clamping Y keeps the derived
             ' gain within plus or minus 18 dB.
             If (p.Y < 0) Then
                 p.Y = 0
-            ElseIf (p.Y > 312) Then
-                p.Y = 312
+            ElseIf (p.Y > H) Then
+                p.Y = H
             End If
             Dim tempYg As String
             ' Only ordinary bands carry gain. The HP and LP points move horizontally only.
             If (PeqEqN < UBound(PeqEqP) + 1) Then
-                ' Y 0..312 maps linearly to +18..-18 dB, rounded to one decimal. For example, Y=78
-                ' gives 18 - 9 = 9.0 dB and Y=156 gives 0 dB.
-                tempYg = FormatNumber(18 - ((36 * p.Y) / 312), 1)
+                ' Y 0..H maps linearly to +18..-18 dB, rounded to one decimal. For example, with
+                ' H = 312, Y=78 gives 18 - 9 = 9.0 dB and Y=156 gives 0 dB.
+                tempYg = FormatNumber(18 - ((36 * p.Y) / H), 1)
                 If (CDbl(tempYg) > PeqEqDataGain(PeqEqN).Maximum) Then
                     tempYg = PeqEqDataGain(PeqEqN).Maximum
                 ElseIf (CDbl(tempYg) < PeqEqDataGain(PeqEqN).Minimum) Then

@@ -267,11 +267,13 @@ Partial Public Class Form1
                 LabelMsg.ForeColor = Color.Black
             End If
             saveToDeviceToolStripTextBox.Enabled = False
-            ' Once the device is lost, an open TongBu window is flagged for closing with
-            ' showTongBuSw = 2.
+            ' Once the device is lost, an open TongBu window is closed here: under Mono,
+            ' TimerForWiFi does not tick while it shows that window, so showTongBuSw = 2 alone
+            ' would not close it.
             If My.Application.OpenForms.Item("TongBu") IsNot Nothing Then
                 zDebug("TongBu已经打开，马上关闭")
                 showTongBuSw = 2
+                closeTongBu()
             End If
         End If
 
@@ -402,7 +404,8 @@ Partial Public Class Form1
                 ' fills bytes 1-4 with 00 00 01 01 and bytes 5-8 with 00 00 80 3F, which is the
                 ' single 1.0 on little-endian Windows. The count is hex, so "10" means 16 values.
                 ' If a frame needs more bytes than the buffer holds, or has fewer value tokens
-                ' than its count, it throws here and is logged without being sent.
+                ' than its count, it throws here and is logged without being sent, and the next
+                ' frame may go.
                 For i = 0 To HID.outputReportBuffer(4) - 1
                     fValue = strTemp(3 + i)
                     byteArray = BitConverter.GetBytes(fValue)
@@ -425,7 +428,7 @@ Partial Public Class Form1
             End If
 
         Catch ex As Exception
-
+            SendDataOkFlag = 1
             zDebug("SendData1异常：" & ex.ToString)
         End Try
     End Sub
@@ -462,6 +465,9 @@ Partial Public Class Form1
                         ' opens.
                         usbClose()
                         showTongBuSw = 2
+                        ' Closed here: under Mono, TimerForWiFi does not tick while it shows the
+                        ' window.
+                        Me.Invoke(New showData(AddressOf closeTongBu))
                         Me.Invoke(New showData(AddressOf OpenMsgBox))
                 End Select
             End While

@@ -54,6 +54,9 @@ Partial Public Class Form1
                             WiFiClose()
                         End If
                         showTongBuSw = 2
+                        ' Closed here: under Mono, TimerForWiFi does not tick while it shows the
+                        ' window (as on the model refusal below).
+                        closeTongBu()
                         MsgBox("Please Update Soft, Your soft is old version!")
                         Me.Close()
                     End If
@@ -130,6 +133,7 @@ Partial Public Class Form1
                             MenuSetUSB.Checked = False
                             usbClose()
                             showTongBuSw = 2
+                            closeTongBu()
                         Else
                             WiFiClose()
                         End If
@@ -416,6 +420,9 @@ Partial Public Class Form1
                         ButtonABbridge.BackColor = SystemColors.Highlight
                         PanelBridgeAB.Visible = False
                         PanelBridgeCD.Visible = False
+                        For i As Integer = 0 To 15
+                            RouteBt(i).Enabled = True
+                        Next
                     Else
                         ButtonABbridge.BackColor = Color.LimeGreen
                         PanelBridgeAB.Visible = True

@@ -117,20 +117,22 @@ Partial Public Class Form1
     ''' checked here; setPbGain accepts a sign only as the first character.
     ''' </summary>
     Private Sub GainText_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+        ' The text of the box typed in, as it stands after the key replaces the selected part.
+        Dim t As String = sender.Text.Remove(sender.SelectionStart, sender.SelectionLength)
         If Char.IsDigit(e.KeyChar) Or e.KeyChar = Chr(8) Or e.KeyChar = "." Then
-            If e.KeyChar = "." And InStr(GainText(GainNum).Text, ".") > 0 Then
+            If e.KeyChar = "." And InStr(t, ".") > 0 Then
                 e.Handled = True
             Else
                 e.Handled = False
             End If
         ElseIf e.KeyChar = "+" Then
-            If InStr(GainText(GainNum).Text, "+") > 0 Then
+            If InStr(t, "+") > 0 Then
                 e.Handled = True
             Else
                 e.Handled = False
             End If
         ElseIf e.KeyChar = "-" Then
-            If InStr(GainText(GainNum).Text, "-") > 0 Then
+            If InStr(t, "-") > 0 Then
                 e.Handled = True
             Else
                 e.Handled = False
@@ -333,8 +335,8 @@ Partial Public Class Form1
     End Sub
     Private Sub checkVolMax()
         If GainVolMaxBt(GainNum).Text = FontOn Then
-            ' CDbl throws if the text is not numeric.
-            If CDbl(GainText(GainNum).Text) > GainVolMaxNum(GainNum).Value Then
+            ' Text that is not a number is left for setPbGain to refuse.
+            If IsNumeric(GainText(GainNum).Text) AndAlso CDbl(GainText(GainNum).Text) > GainVolMaxNum(GainNum).Value Then
                 GainText(GainNum).Text = GainVolMaxNum(GainNum).Value
             End If
         End If

@@ -136,6 +136,7 @@ Partial Public Class Form1
             End If
 
         Catch ex As Exception
+            FileClose(1)
             zDebug("zOpenFile_FileOk异常：" & ex.ToString)
         End Try
 

@@ -207,17 +207,23 @@ Public Module Harness
     End Sub
 
     ''' <summary>
-    ''' A first start in an empty folder, connected over WiFi to a fresh device stand-in; beforeStart
-    ''' runs once the stand-in is up and before Form1 loads (to preset its registers). Form1 and the
-    ''' stand-in are closed afterwards.
+    ''' A first start in an empty folder, connected over WiFi (or USB) to a fresh device stand-in;
+    ''' beforeStart runs once the stand-in is up and before Form1 loads (to preset its registers).
+    ''' Form1 and the stand-in are closed afterwards.
     ''' </summary>
-    Public Sub Connected(test As Action(Of TelmeMex.Form1, Box), Optional beforeStart As Action(Of Box) = Nothing)
+    Public Sub Connected(test As Action(Of TelmeMex.Form1, Box), Optional beforeStart As Action(Of Box) = Nothing, Optional usb As Boolean = False)
         FreshFolder()
-        Using box As New Box()
+        Using box As New Box(usb)
             If beforeStart IsNot Nothing Then beforeStart(box)
             Dim f = OpenForm1()
             Try
-                ConnectWiFi(f)
+                If usb Then
+                    ' USB is the connection mode a first start writes, so the link opens at once.
+                    Assert.True(WaitFor(Function() f.LabelMsg.Text = "Connect Success", 20))
+                    Assert.True(WaitFor(Function() SyncDone(f), 60))
+                Else
+                    ConnectWiFi(f)
+                End If
                 test(f, box)
             Finally
                 DisposeForm1()

@@ -13,6 +13,11 @@ Public Class PanelTests
                       Assert.True(box.Saw("RX wifi 0006 00 01 -10"))
                       UiDialogs(Sub() f.Button77.PerformClick(), Message("Apply matrix changes?", "Yes"))
                       Assert.True(box.Saw("RX wifi 0611 00 01 0"))
+                      ' The box sets the preset's switches itself (cells 1, 5, 9, 13): the next connection's sync shows them.
+                      Ui(Sub() f.MenuSetWiFi.PerformClick())
+                      Threading.Thread.Sleep(1000)
+                      ConnectWiFi(f)
+                      Assert.Equal({"ON", "OFF"}, Ui(Function() {f.Button10.Text, f.Button9.Text}))
                   End Sub)
     End Sub
 
@@ -28,6 +33,24 @@ Public Class PanelTests
                       Assert.True(box.Saw("RX wifi 0021 00 01 6"))
                       Assert.Equal("6.0", Ui(Function() f.TextBox1.Text))
                       Assert.True(box.Saw("RX wifi 0031 00 01 1"))
+                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub GainTypedWithTheKeyboardGoesOutAsTypedAndAnEmptyBoxIsRefused()
+        Connected(Sub(f, box)
+                      Dim gains = CType(Field(f, "GainText"), TextBox())
+                      Ui(Sub() f.BtGain.PerformClick())
+                      ' The box used last (channel 2) holds "-3.0": that does not stop a sign or a dot typed in channel 1.
+                      TypeInto(gains(2), "ctrl+a minus 3 Return")
+                      Assert.True(box.Saw("RX wifi 0022 00 01 -3"))
+                      TypeInto(gains(1), "ctrl+a minus 1 2 period 5 Return")
+                      Assert.True(box.Saw("RX wifi 0021 00 01 -12.5"))
+                      ' Enter selects the value, so the next one typed replaces it, sign and all.
+                      Xdo("key minus 7 Return")
+                      Assert.True(box.Saw("RX wifi 0021 00 01 -7"))
+                      UiDialogs(Sub() Xdo("key BackSpace Return"), Message("Error Data："))
+                      Assert.Equal("-7.0", Ui(Function() gains(1).Text))
                   End Sub)
     End Sub
 
@@ -123,14 +146,16 @@ Public Class PanelTests
                       SelectPeqChannel(f, f.BtOutputB)
                       Assert.Equal({1500D, 2D, 3D}, Ui(Function() {f.NumericUpDown129.Value, f.NumericUpDown127.Value, f.NumericUpDown132.Value}))
                       Dim before = Ui(Function() New Drawing.Bitmap(f.PictureBox18.Image))
+                      Dim start = Ui(Function() CType(Field(f, "PeqEqP"), Drawing.PointF())(0))
                       ' Left drag: right and up raises Fc and gain.
                       Drag(f, 1, 40, -30)
                       Dim fc = Ui(Function() f.NumericUpDown129.Value)
                       Dim gain = Ui(Function() f.NumericUpDown132.Value)
                       Assert.True(fc > 1500 And gain > 3)
                       Assert.True(box.Saw("RX wifi 0240 00 06 1 " & fc & " 2 " & gain & " 0 0"))
-                      ' The curve is redrawn with the band's point where it now is.
+                      ' The curve is redrawn with the band's point where it now is, under the mouse.
                       Dim p = Ui(Function() CType(Field(f, "PeqEqP"), Drawing.PointF())(0))
+                      Assert.InRange(p.Y, CInt(start.Y) - 31, CInt(start.Y) - 29)
                       Assert.NotEqual(before.GetPixel(CInt(p.X), CInt(p.Y)), Ui(Function() CType(f.PictureBox18.Image, Drawing.Bitmap).GetPixel(CInt(p.X), CInt(p.Y))))
                       ' Right drag: 5 px left raises Q by 0.5.
                       Drag(f, 3, -5, 0)
@@ -150,7 +175,17 @@ Public Class PanelTests
                        Dim q = CType(Field(f, "PeqEqP"), Drawing.PointF())(0)
                        Return f.PictureBox18.PointToScreen(New Drawing.Point(CInt(q.X), CInt(q.Y)))
                    End Function)
-        For Each args In {"mousemove " & p.X & " " & p.Y, "mousedown " & button, "mousemove " & (p.X + dx) & " " & (p.Y + dy), "mouseup " & button}
+        Xdo("mousemove " & p.X & " " & p.Y, "mousedown " & button, "mousemove " & (p.X + dx) & " " & (p.Y + dy), "mouseup " & button)
+    End Sub
+
+    ' Clicks into the box and presses keys (xdotool key names), as a user does.
+    Private Sub TypeInto(box As TextBox, keys As String)
+        Dim p = Ui(Function() box.PointToScreen(New Drawing.Point(box.Width \ 2, box.Height \ 2)))
+        Xdo("mousemove " & p.X & " " & p.Y, "click 1", "key --delay 100 " & keys)
+    End Sub
+
+    Private Sub Xdo(ParamArray commands As String())
+        For Each args In commands
             Process.Start("xdotool", args).WaitForExit()
             Threading.Thread.Sleep(300)
         Next
@@ -186,6 +221,12 @@ Public Class PanelTests
                       Ui(Sub() f.BtRoute.PerformClick())
                       Assert.Equal({"ON", "OFF"}, Ui(Function() {f.Button7.Text, f.Button6.Text}))
                       Assert.False(Ui(Function() f.Button6.Enabled))
+                      ' Reset All brings the device, and its next sync, back to unbridged: the matrix is free again.
+                      UiDialogs(Sub()
+                                    f.BtSystemset.PerformClick()
+                                    f.sysResetBt.PerformClick()
+                                End Sub, Message("Reset All?", "Yes"))
+                      Assert.True(WaitFor(Function() f.Button6.Enabled))
                   End Sub, Sub(box) box.Preset(&H604, 1))
     End Sub
 End Class

@@ -9,14 +9,14 @@ Public Class SystemPanelTests
     End Sub
 
     <Fact>
-    Public Sub PowerOffAsksFirstAndPowerOnDoesNot()
+    Public Sub PowerOffAsksFirstAndPowerOnDoesNotOverUsb()
         Connected(Sub(f, box)
                       UiDialogs(Sub() f.PowerBt.PerformClick(), Message("Do you need to power off?", "Yes"))
-                      Assert.True(box.Saw("RX wifi 0602 00 01 0"))
+                      Assert.True(box.Saw("RX usb 0602 00 01 0"))
                       Assert.True(WaitFor(Function() CInt(Field(f, "PowerFlag")) = 0))
                       Ui(Sub() f.PowerBt.PerformClick())
-                      Assert.True(box.Saw("RX wifi 0602 00 01 1"))
-                  End Sub)
+                      Assert.True(box.Saw("RX usb 0602 00 01 1"))
+                  End Sub, usb:=True)
     End Sub
 
     <Fact>

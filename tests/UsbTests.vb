@@ -52,11 +52,13 @@ Public Class SilentUsbDeviceTests
                 End While
                 Assert.Equal(2, reports)
                 Assert.Equal("Connect Success", Ui(Function() f.LabelMsg.Text))
+                ' The sync window waits for an answer that never comes, until the device goes away.
+                Assert.True(WaitFor(Function() TelmeMex.My.MyProject.Forms.TongBu.Visible))
+                UiDialogs(Sub() link.Close(), Message("The product model you selected does not match the software name!"))
             End Using
+            Assert.True(WaitFor(Function() SyncDone(f)))
         Finally
             device.Stop()
-            ' The sync window waits for an answer that never comes.
-            Ui(Sub() TelmeMex.My.MyProject.Forms.TongBu.Close())
             DisposeForm1()
         End Try
     End Sub

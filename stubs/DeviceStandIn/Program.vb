@@ -142,9 +142,14 @@ Module Program
                 Select Case addr
                     Case &H600                               ' device select: model, firmware, power
                         out.AddRange(Frames(&H600, 3))
-                    Case &H602                               ' power
+                    Case &H602                               ' power: answered as a device select is
                         regs(&H602) = first
-                        out.AddRange(Frames(&H602, 1))
+                        out.AddRange(Frames(&H600, 3))
+                    Case &H611                               ' route preset: the box sets the switches
+                        regs(&H611) = first                  ' as RouteSetPre/RouteSetData set the buttons
+                        For i As Integer = 0 To 15           ' 1 = 3In3Out (diagonal), 0 = 1In3Out (column 1)
+                            regs(16 + i) = If(If(n = 1, i Mod 5 = 0, i Mod 4 = 1), 1, 0)
+                        Next
                     Case &H368                               ' recall scene n
                         If slots.ContainsKey(n) Then Array.Copy(slots(n), regs, &H400)
                         regs(&H368) = n
