@@ -264,8 +264,8 @@ Module Program
             Log("wifi", addr, head(2), v)
             Dim group As New MemoryStream()
             For Each f As Byte() In Handle(addr, head(2), v)
-                ' "Sync finished" waits until the program has opened its Synchronizing window
-                ' (its 100 ms timer does that); if it came first, that window would stay open.
+                ' "Sync finished" comes after a pause, as from the box, so the program's
+                ' Synchronizing window (opened by its 100 ms timer) is up for a moment.
                 Dim syncEnd As Boolean = (f(2) <> 0)
                 If syncEnd Or group.Length + f.Length > WIFI_GROUP Then
                     s.Write(group.ToArray(), 0, CInt(group.Length)) : group.SetLength(0)
