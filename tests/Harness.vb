@@ -207,6 +207,15 @@ Public Module Harness
     End Sub
 
     ''' <summary>
+    ''' USB is the connection mode a first start writes, so the link opens at once; waits until the
+    ''' sync has filled the screen.
+    ''' </summary>
+    Public Sub ConnectUsb(f As TelmeMex.Form1)
+        Assert.True(WaitFor(Function() f.LabelMsg.Text = "Connect Success", 20))
+        Assert.True(WaitFor(Function() SyncDone(f), 60))
+    End Sub
+
+    ''' <summary>
     ''' A first start in an empty folder, connected over WiFi (or USB) to a fresh device stand-in;
     ''' beforeStart runs once the stand-in is up and before Form1 loads (to preset its registers).
     ''' Form1 and the stand-in are closed afterwards.
@@ -217,13 +226,7 @@ Public Module Harness
             If beforeStart IsNot Nothing Then beforeStart(box)
             Dim f = OpenForm1()
             Try
-                If usb Then
-                    ' USB is the connection mode a first start writes, so the link opens at once.
-                    Assert.True(WaitFor(Function() f.LabelMsg.Text = "Connect Success", 20))
-                    Assert.True(WaitFor(Function() SyncDone(f), 60))
-                Else
-                    ConnectWiFi(f)
-                End If
+                If usb Then ConnectUsb(f) Else ConnectWiFi(f)
                 test(f, box)
             Finally
                 DisposeForm1()
