@@ -11,6 +11,8 @@ Module CreateCursor
 
     Private Declare Function GetIconInfo Lib "user32.dll" (ByVal hIcon As IntPtr, ByRef pIconInfo As IconInfo) As Boolean
     Private Declare Function CreateIconIndirect Lib "user32.dll" (ByRef pIconInfo As IconInfo) As IntPtr
+    Private Declare Function DestroyIcon Lib "user32.dll" (ByVal hIcon As IntPtr) As Boolean
+    Private Declare Function DeleteObject Lib "gdi32.dll" (ByVal hObject As IntPtr) As Boolean
     Declare Function LoadCursorFromFile Lib "user32" Alias "LoadCursorFromFileA" (ByVal lpFileName As String) As IntPtr   '根据cur文件创建鼠标
     Declare Function SetSystemCursor Lib "user32" (ByVal hCursor As IntPtr, ByVal id As Integer) As Boolean
     Declare Function SystemParametersInfo Lib "user32" Alias "SystemParametersInfoA" (ByVal uiAction As Integer, ByVal uiParam As Integer, ByVal pvParam As IntPtr, ByVal fWinLni As Integer) As Boolean
@@ -28,19 +30,24 @@ Module CreateCursor
         tmp.yHotspot = yHotSpot
         ' False makes this a cursor; only cursors honour the hotspot fields.
         tmp.fIcon = False
-        ptr = CreateIconIndirect(tmp)
-        Return New Cursor(ptr)
+        Dim hCursor As IntPtr = CreateIconIndirect(tmp)
+        DestroyIcon(ptr)
+        DeleteObject(tmp.hbmMask)
+        DeleteObject(tmp.hbmColor)
+        Return New Cursor(hCursor)
 
     End Function
 
     '根据cur文件创建鼠标方法二
     Public Function myMouseCursor(ByVal MouseFilePath As String) As Cursor
-        ' If loading throws, the result still wraps the current cursor's handle.
+        ' If loading fails or throws, the result still wraps the current cursor's handle.
         Dim MyCur As New Cursor(Cursor.Current.Handle)
         Try
             Dim myPic As IntPtr = LoadCursorFromFile(MouseFilePath)
             ' Cursor has no handle setter, so reflection writes its field named handle.
-            MyCur.GetType().InvokeMember("handle", Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.SetField, Nothing, MyCur, New Object() {myPic})
+            If myPic <> IntPtr.Zero Then
+                MyCur.GetType().InvokeMember("handle", Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.SetField, Nothing, MyCur, New Object() {myPic})
+            End If
         Catch ex As Exception
             Form1.zDebug(ex.ToString)
         End Try

@@ -1,8 +1,8 @@
-/* Stand-in for the Windows DLL functions the program declares: user32 (cursors), shell32
- * (ShellExecuteA), kernel32 (FormatMessage, and the device-file calls of USBHid.vb), hid.dll and
- * setupapi.dll (one HID device, 0483:5750, whose reports go over loopback TCP to the device
- * stand-in, see below). Built as libwinstub.so and mapped in by TelmeMex.exe.config under Mono;
- * Windows uses the real DLLs. */
+/* Stand-in for the Windows DLL functions the program declares: user32 and gdi32 (cursors),
+ * shell32 (ShellExecuteA), kernel32 (FormatMessage, and the device-file calls of USBHid.vb),
+ * hid.dll and setupapi.dll (one HID device, 0483:5750, whose reports go over loopback TCP to
+ * the device stand-in, see below). Built as libwinstub.so and mapped in by TelmeMex.exe.config
+ * under Mono; Windows uses the real DLLs. */
 #include <stdint.h>
 #include <stdio.h>
 #include <stdlib.h>
@@ -17,7 +17,8 @@
 #include <netinet/tcp.h>
 #include <sys/socket.h>
 
-/* user32: cursors are left to Mono's own default cursor, so no icon handle is made. */
+/* user32 and gdi32: cursors are left to Mono's own default cursor, so no icon handle is made
+ * and there is nothing to free. */
 typedef struct { int32_t fIcon, xHotspot, yHotspot; intptr_t hbmMask, hbmColor; } IconInfo;
 
 int32_t GetIconInfo(intptr_t hIcon, IconInfo *info)
@@ -29,6 +30,16 @@ int32_t GetIconInfo(intptr_t hIcon, IconInfo *info)
 intptr_t CreateIconIndirect(IconInfo *info)
 {
     return 0;
+}
+
+int32_t DestroyIcon(intptr_t hIcon)
+{
+    return 1;
+}
+
+int32_t DeleteObject(intptr_t hObject)
+{
+    return 1;
 }
 
 /* shell32: opens the file with xdg-open; returns > 32 when the file is there, 2 when it is not. */
