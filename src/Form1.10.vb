@@ -394,6 +394,8 @@ Partial Public Class Form1
             ' both filter selectors.
             If TestMode = 0 Then
                 If index = 4 Then
+                    PeqEqDataHPFilter.Visible = True
+                    PeqEqDataLPFilter.Visible = True
                     PeqEqDataHPFc.Minimum = 20
                     PeqEqDataHPFc.Maximum = 20000
                     PeqEqDataLPFc.Minimum = 20
