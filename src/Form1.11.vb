@@ -35,6 +35,7 @@ Partial Public Class Form1
         PeqG.FillRectangle(PeqLGB2, New RectangleF(0, PeqH / 4 + 1, PeqW, PeqH / 4))
         PeqG.FillRectangle(PeqLGB3, New RectangleF(0, PeqH / 2 + 1, PeqW, PeqH / 4))
         PeqG.FillRectangle(PeqLGB4, New RectangleF(0, PeqH / 4 * 3 + 1, PeqW, PeqH / 4))
+        PeqLGB1.Dispose() : PeqLGB2.Dispose() : PeqLGB3.Dispose() : PeqLGB4.Dispose()
 
         'draw axit--------------------------------------------------------------------
 
@@ -459,7 +460,8 @@ Partial Public Class Form1
         ' PeqOffsetY (5.5) centres the 10 × 10 marker squares on their point and is applied to
         ' both x and y. PeqOffsetX is used only to place the label text.
         PeqOffsetY = 5.5 : PeqOffsetX = 6.0
-        Dim PeqFont As New Font(New FontFamily(myFontName), 10, FontStyle.Regular)
+        Dim PeqFontFamily As New FontFamily(myFontName)
+        Dim PeqFont As New Font(PeqFontFamily, 10, FontStyle.Regular)
         For i = 0 To UBound(PeqEqP) Step 1
             If PeqEqCheckBox(i).Checked Then
                 If (i = eqNum) And (PeqEqMouseDownLR <> 0) Then
@@ -530,6 +532,8 @@ Partial Public Class Form1
                 PeqG.DrawString(daStr, New Font(New FontFamily(myFontName), 20, FontStyle.Bold), New SolidBrush(Color.FromArgb(200, 99, 154, 244)), PeqW / 2 - 130, 0)
             End If
         End If
+
+        PeqFont.Dispose() : PeqFontFamily.Dispose() : axitPen.Dispose()
 
         ' While selectPeqChInitFlag is set, PeqG is drawn into but the picture box is not
         ' repainted. The caller must refresh it afterwards.
