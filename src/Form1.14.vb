@@ -219,6 +219,7 @@ Partial Public Class Form1
                 WiFiConnectCount = 100              '设置超时时间：100*0.1S
             Catch exception As SocketException
                 zDebug("WiFi连接失败：" & exception.ToString)
+                If mySocket IsNot Nothing Then mySocket.Close()
                 mySocket = Nothing
                 WiFiPollingSendSw = 0
                 MessageBox.Show("WiFi连接失败!请连接WiFi:HFSeries并重试")
@@ -344,9 +345,10 @@ Partial Public Class Form1
                 ' 每次从套节字中接收 4K 字节   receiveBytes.Length 是 4K字节
                 len = mySocket.Receive(buffer)
 
-                ' Zero bytes means the device closed the connection. The thread then ends without
-                ' calling WiFiClose, so the socket and the status label stay as they were.
+                ' Zero bytes means the device closed the connection, so the link is closed through
+                ' WiFiClose and the thread ends.
                 If len = 0 Then
+                    WiFiClose()
                     Return
                 End If
 
