@@ -310,8 +310,12 @@ Partial Public Class Form1
                     ' showRdataTure sets it back to 1 after a reply, readFuc after a read timeout.
                     If SendDataOkFlag = 1 Then
                         SendDataOkFlag = 0
-                        SendData1(usbToMcuData(0))
-                        usbToMcuData.RemoveAt(0)
+                        Dim frame As String
+                        SyncLock usbToMcuData
+                            frame = usbToMcuData(0)
+                            usbToMcuData.RemoveAt(0)
+                        End SyncLock
+                        SendData1(frame)
                     End If
                 End If
             End If
@@ -352,7 +356,9 @@ Partial Public Class Form1
         ' USB frames are only queued here; usbSendData sends them in order. With no device
         ' detected the frame is dropped for USB but can still go out over WiFi.
         If HID.myDeviceDetected = True Then
-            usbToMcuData.Add(s) '加入到队列等待发送
+            SyncLock usbToMcuData
+                usbToMcuData.Add(s) '加入到队列等待发送
+            End SyncLock
         End If
         If mySocket Is Nothing Then Exit Sub
         If RxStop = False Then
@@ -390,7 +396,7 @@ Partial Public Class Form1
                 Dim fValue As Single
                 Dim byteArray() As Byte
                 strTemp = Split(data, " ")
-                For i = 0 To UBound(HID.outputReportBuffer) - 1
+                For i = 0 To UBound(HID.outputReportBuffer)
                     HID.outputReportBuffer(i) = 0
                 Next
                 ' The string form is "AAAA RW NN v1 v2 ...". AAAA is a 4-digit hex address split
