@@ -198,6 +198,10 @@ Partial Public Class Form1
 
         ' The Graphics comes from CreateGraphics, so this method owns it and disposes it here.
         myg.Dispose()
+        drawPen.Dispose()
+        draw1Pen.Dispose()
+        draw2Pen.Dispose()
+        draw3Pen.Dispose()
 
     End Sub
 
