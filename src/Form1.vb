@@ -150,10 +150,10 @@ Partial Public Class Form1
         Dim bytes1 As String() = Split(data, "=")
         ' The key before "=" is read as hex. The ranges below are decimal, so line "2000" is case
         ' 8192 and "1000" is case 4096.
-        Dim strHex28 As UInt16 = CType("&H" & Trim(bytes1(0)), UInt16)
-        Dim StrData2 As String = Trim(bytes1(1))
-        zDebug(CType(strHex28, String) & ":" & StrData2)
         Try
+            Dim strHex28 As UInt16 = CType("&H" & Trim(bytes1(0)), UInt16)
+            Dim StrData2 As String = Trim(bytes1(1))
+            zDebug(CType(strHex28, String) & ":" & StrData2)
             Select Case strHex28
                 Case 8192
                     If StrData2 = Text Then
