@@ -69,7 +69,7 @@ Public Class Lock
     End Sub
 
     Private Sub UnLockBt_Click(sender As Object, e As EventArgs) Handles UnLockBt.Click
-        If TextSn.Text = sn Or TextSn.Text = AdminPasssWord Then
+        If TextSn.Text = sn Then
             Form1.Enabled = True
             Me.Close()
         Else
@@ -87,7 +87,7 @@ Public Class Lock
     End Sub
 
     Private Sub ButtonChangeOK_Click(sender As Object, e As EventArgs) Handles ButtonChangeOK.Click
-        If TextBoxOldSn.Text = sn Or TextBoxOldSn.Text = AdminPasssWord Then
+        If TextBoxOldSn.Text = sn Then
             If TextBoxNewSn0.Text.Length = 4 Then
                 If TextBoxNewSn0.Text = sn Then
                     MsgBox("New passwords cannot be the same as the old passwords!", MsgBoxStyle.Exclamation, "Error")
