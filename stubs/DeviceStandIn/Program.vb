@@ -102,7 +102,8 @@ Module Program
         Next
     End Sub
 
-    ' The program's frequency scale (Form1.13.vb setDataFc/getDataFc): 228 px per decade from 10 Hz.
+    ' The program's frequency scale (Form1.PeqCurve.vb setDataFc/getDataFc): 228 px per decade
+    ' from 10 Hz.
     ReadOnly steps() As Integer = {69, 40, 28, 22, 18, 16, 13, 12, 10}
     Function FcToPx(f As Single) As Single
         Dim base As Single = 10, d As Integer = 0
@@ -278,7 +279,7 @@ Module Program
     End Sub
 
     ' USB: 64-byte reports (no report id) both ways, one frame per report. The program reads one
-    ' report per request and its send queue waits for that reply (Form1.4.vb usbSendData /
+    ' report per request and its send queue waits for that reply (Form1.Usb.vb usbSendData /
     ' showRdataTure), so every request must leave at least one report to read: a request with no
     ' reply gets its own report back (the program drops it as an echo). Replies are counted against
     ' requests, so a poll made while earlier replies are still unread adds no level report.
