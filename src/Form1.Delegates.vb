@@ -1,14 +1,6 @@
 Partial Class Form1
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents Label575 As Label
-    Friend WithEvents Label576 As Label
-    Friend WithEvents sysWiFiChangeBt As Button
-    Friend WithEvents DeviceInfo As Label
-    Friend WithEvents Label577 As Label
-    Friend WithEvents Label702 As Label
-    Friend WithEvents BtTestModeSnCancle As Button
-
     ''' <summary>
     ''' These delegate types are Private, so they can be used only inside Form1.
     ''' </summary>
