@@ -308,7 +308,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub showRdataTureWiFi111111111111111(ByRef buffer() As Byte, ByRef len As Integer)
+    Private Sub showRdataTureWiFiOnePacket(ByRef buffer() As Byte, ByRef len As Integer)
         Try
             Dim msgTest = ""
             For k = 0 To len

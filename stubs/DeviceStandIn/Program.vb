@@ -1,8 +1,8 @@
 ' DeviceStandIn: a stand-in for the SWAN HFSeries DSP box, which these machines lack. It listens on
 ' loopback (127.0.0.1) only: the WiFi link on port 8060 (as TelmeMex connects to the box) and a
 ' USB report channel on port 8061 for the native HID stand-in (64-byte HID reports without the
-' report-id byte). It keeps a register table, stores writes and answers requests from that table
-' (protocol: /work/shared/NOTES.md section 6). Every request is printed on one line to stdout.
+' report-id byte). It keeps a register table, stores writes and answers requests from that table.
+' Every request is printed on one line to stdout.
 '
 ' Usage: mono DeviceStandIn.exe [--model N] [--firmware N] [--port N] [--usb-port N]
 Imports System.Collections.Generic
