@@ -184,9 +184,8 @@ Partial Public Class Form1
         mb = MsgBox("再次确认是否了解并进入高级模式？", MsgBoxStyle.YesNo Or MsgBoxStyle.Question Or MsgBoxStyle.DefaultButton2, setResetMsgBoxTitle)
         If mb = MsgBoxResult.Yes Then
             Dim pw = ReadSaveFile("testModeSn")
-            ' Either the code saved under "testModeSn" or the admin password, when one is set, is
-            ' accepted.
-            If TextBoxTestModeSn.Text = pw Or (Lock.AdminPasssWord <> "" AndAlso TextBoxTestModeSn.Text = Lock.AdminPasssWord) Then
+            ' The code saved under "testModeSn" is accepted.
+            If TextBoxTestModeSn.Text = pw Then
                 setTestMode()
                 ' Sends the mode value after the toggle, so the device gets 1 on entry and 0 on
                 ' exit.
@@ -228,7 +227,7 @@ Partial Public Class Form1
     End Sub
     Private Sub BtTestModeSnOK_Click(sender As Object, e As EventArgs) Handles BtTestModeSnOK.Click
         Dim pw = ReadSaveFile("testModeSn")
-        If TextBoxTestModeSn.Text = pw Or (Lock.AdminPasssWord <> "" AndAlso TextBoxTestModeSn.Text = Lock.AdminPasssWord) Then
+        If TextBoxTestModeSn.Text = pw Then
             PanelTestModeSn.Visible = False
             setTestMode()
             SendData("0610 0 1 " & TestModeForYongHu.ToString)

@@ -3,7 +3,6 @@ Public Class Lock
     Public Label1Text0 = "请输入4位密码："
     Public Label1Text1 = "已锁定，请输入密码解锁："
     Public ChangePassWordBtText = "修改密码"
-    Public AdminPasssWord As String = ""
     Public Label2Text = "请输入原密码："
     Public Label3Text = "请输入新密码："
 
@@ -67,7 +66,7 @@ Public Class Lock
     End Sub
 
     Private Sub UnLockBt_Click(sender As Object, e As EventArgs) Handles UnLockBt.Click
-        If TextSn.Text = sn Or (AdminPasssWord <> "" AndAlso TextSn.Text = AdminPasssWord) Then    '密码正确或者是管理员密码，解锁
+        If TextSn.Text = sn Then    '密码正确，解锁
             Form1.Enabled = True
             Me.Close()
         Else
@@ -86,7 +85,7 @@ Public Class Lock
     End Sub
 
     Private Sub ButtonChangeOK_Click(sender As Object, e As EventArgs) Handles ButtonChangeOK.Click
-        If TextBoxOldSn.Text = sn Or (AdminPasssWord <> "" AndAlso TextBoxOldSn.Text = AdminPasssWord) Then     '原密码正确或者是管理员密码
+        If TextBoxOldSn.Text = sn Then     '原密码正确
             If TextBoxNewSn0.Text.Length = 4 Then                               '新密码长度符合
                 If TextBoxNewSn0.Text = sn Then
                     MsgBox("New passwords cannot be the same as the old passwords!", MsgBoxStyle.Exclamation, "Error")
