@@ -26,10 +26,12 @@ Partial Public Class Form1
     End Sub
 
     Private Sub GainBt_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        ' Text that is not a number (a lone sign typed and not yet entered) is refused first, so
+        ' the step starts from the accepted value.
+        If Not IsNumeric(GainText(GainNum).Text) Then errorShow()
         If e.Delta > 0 Then
-            ' Text += 0.1 reads the text as a number and writes the sum back as text, so
-            ' non-numeric text throws here. Only wheel-up applies the cap; the -60 floor is
-            ' applied later in setPbGain.
+            ' Text += 0.1 reads the text as a number and writes the sum back as text. Only
+            ' wheel-up applies the cap; the -60 floor is applied later in setPbGain.
             GainText(GainNum).Text += 0.1
             checkVolMax()
         Else
@@ -44,9 +46,9 @@ Partial Public Class Form1
         GainText(GainNum).Text = GainStrData(GainNum)
     End Sub
     Private Sub setPbGain()
-        ' Rejects empty text, a sign followed by a bare dot, and more than one dot. errorShow puts
-        ' back the last accepted value from GainStrData.
-        If Trim(GainText(GainNum).Text) = "" Or Trim(GainText(GainNum).Text) = "+." Or Trim(GainText(GainNum).Text) = "-." Or Len(GainText(GainNum).Text) - Len(Replace(GainText(GainNum).Text, ".", "")) > 1 Then
+        ' Rejects empty text, a lone sign, a sign followed by a bare dot, and more than one dot.
+        ' errorShow puts back the last accepted value from GainStrData.
+        If Trim(GainText(GainNum).Text) = "" Or Trim(GainText(GainNum).Text) = "+" Or Trim(GainText(GainNum).Text) = "-" Or Trim(GainText(GainNum).Text) = "+." Or Trim(GainText(GainNum).Text) = "-." Or Len(GainText(GainNum).Text) - Len(Replace(GainText(GainNum).Text, ".", "")) > 1 Then
             errorShow()
             Exit Sub
         End If
@@ -176,6 +178,8 @@ Partial Public Class Form1
                 Exit For
             End If
         Next
+        ' As on the knob: text that is not a number is refused before the step.
+        If Not IsNumeric(GainText(GainNum).Text) Then errorShow()
         If e.Delta > 0 Then
             GainText(GainNum).Text += 0.1
             checkVolMax()

@@ -51,6 +51,12 @@ Public Class PanelTests
                       Assert.True(box.Saw("RX wifi 0021 00 01 -7"))
                       UiDialogs(Sub() Xdo("key BackSpace Return"), Message("Error Data："))
                       Assert.Equal("-7.0", Ui(Function() gains(1).Text))
+                      ' A lone sign is refused on Enter, and the wheel over it steps from the last value.
+                      UiDialogs(Sub() TypeInto(gains(1), "ctrl+a minus Return"), Message("Error Data：-"))
+                      Assert.Equal("-7.0", Ui(Function() gains(1).Text))
+                      TypeInto(gains(1), "ctrl+a minus")
+                      UiDialogs(Sub() Xdo("click 4"), Message("Error Data：-"))
+                      Assert.True(box.Saw("RX wifi 0021 00 01 -6.9"))
                   End Sub)
     End Sub
 
@@ -75,6 +81,12 @@ Public Class PanelTests
                              CallPrivate(f.GainBtAll, "OnMouseWheel", New MouseEventArgs(MouseButtons.None, 0, 5, 5, -120))
                          End Sub)
                       Assert.True(box.Saw("RX wifi 0369 00 01 -7.1"))
+                      ' A sign typed in its box and not entered is refused before the knob's wheel steps.
+                      UiDialogs(Sub()
+                                    f.GainTextAll.Text = "-"
+                                    CallPrivate(f.GainBtAll, "OnMouseWheel", New MouseEventArgs(MouseButtons.None, 0, 5, 5, -120))
+                                End Sub, Message("Error Data：-"))
+                      Assert.True(box.Saw("RX wifi 0369 00 01 -7.2"))
                       Ui(Sub() f.GainMuteBtAll.PerformClick())
                       Assert.True(box.Saw("RX wifi 036A 00 01 1"))
                   End Sub, Sub(box) box.Preset(&H369, -7))
