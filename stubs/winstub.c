@@ -43,8 +43,8 @@ int32_t DeleteObject(intptr_t hObject)
 }
 
 /* shell32: opens the file with xdg-open; returns > 32 when the file is there, 2 when it is not. */
-int64_t ShellExecuteA(int64_t hWnd, const char *operation, const char *file, const char *parameters,
-                      const char *directory, int64_t showCmd)
+intptr_t ShellExecuteA(intptr_t hWnd, const char *operation, const char *file, const char *parameters,
+                       const char *directory, int32_t showCmd)
 {
     char path[4096];
     snprintf(path, sizeof path, "%s", file);
