@@ -225,13 +225,14 @@ Partial Public Class Form1
 
     Private Function getSaveData(s As String)
         Dim strArr As String()
-        ' The stored value must contain "/" when LanguageEng is checked, otherwise strArr(1) is
-        ' out of range. An absent key splits to a single empty element.
+        ' A stored value is "English/Chinese", as OpenInitFont reads it. It must contain "/" when
+        ' LanguageEng is not checked, otherwise strArr(1) is out of range. An absent key splits to
+        ' a single empty element.
         strArr = Split(ReadSaveFile(s), "/")
         If LanguageEng.Checked = True Then
-            Return strArr(1)
+            Return strArr(0)
         End If
-        Return strArr(0)
+        Return strArr(1)
     End Function
 
     Private Sub initReNamePre()
